@@ -159,6 +159,7 @@ Partial Public Class EditorFenster
 
         ' The files come from the program folder and go to the preset folder.
         If ErstesMalNachInstallation = True Then
+            My.Computer.FileSystem.CreateDirectory(loc_miraTra_iniPreSetPath)
             ' werte erstmalig in die PreSets schreiben
             For Wert = 1 To 9
                 Quell = System.Windows.Forms.Application.StartupPath & "\PreSet" & Trim(Wert) & ".rtf"

@@ -65,7 +65,6 @@ Module Module1
     Public loc_miraTra_neuchm As String = loc_miraTra_iniPreSetPath & "\miraTra_neu.chm"             ' wird das sein neues miraTra.chm im lokalen Verzeichnis
 
 
-    Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     ' Schreibt in die *.ini-Datei strKey und dessen Wert in strSection
 
     Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
@@ -78,8 +77,6 @@ Module Module1
     ' Name:  MP3 Module
     '*************************************
 
-    Public Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpszCommand As String, ByVal lpszReturnString As String, ByVal cchReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
-    Public Declare Function GetShortPathName Lib "kernel32" Alias "GetShortPathNameA" (ByVal lpszLongPath As String, ByVal lpszShortPath As String, ByVal cchBuffer As Integer) As Integer
     Public UhrSchirm As Screen, CntDwnSchirm As Screen, Schirm1 As Integer, Schirm2 As Integer, ErstesMalNachInstallation As Boolean, iW1An As Boolean, _
           EditModus As Boolean, iW1WarNochNieAn As Boolean, BackFromLock As Boolean, Opt_LaedtEinstellungen As Boolean, _
           MausUEberInfoUnten As Boolean, NotifyStatus As Boolean, EditorIstTopMost As Boolean, ZurueckZuPPT As Boolean, iW1AutoAus As Boolean

@@ -86,7 +86,7 @@ Public Class Uhr
         'Zifferblatt
         If ZBAn Then
             ZBFarbe = New SolidBrush(Farbe_ZB)
-            Peter.FillEllipse(ZBFarbe, UhrMPx - UhrRadius, UhrMPy - UhrRadius, 2 * UhrRadius, 2 * UhrRadius)
+            Peter.FillEllipse(ZBFarbe, CSng(UhrMPx - UhrRadius), CSng(UhrMPy - UhrRadius), CSng(2 * UhrRadius), CSng(2 * UhrRadius))
         End If
         If ZBRandAn Then
             Dim ZBRand As New Pen(Farbe_ZBRand, ZBRandBreite)

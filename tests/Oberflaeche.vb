@@ -1,0 +1,85 @@
+' Hilfen für die Tests: alles, was Formulare anfasst, läuft auf einem einzigen UI-Thread,
+' jeder Test in einem frischen Datenordner unter dem HOME des Testlaufs.
+Imports System.IO
+Imports System.Threading
+
+Public Module Oberflaeche
+
+    Private Auftraege As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    ' Führt Aktion auf dem UI-Thread aus und gibt dessen Ausnahme weiter
+    Public Sub AufUi(ByVal Aktion As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each Auftrag In Auftraege.GetConsumingEnumerable()
+                                          Auftrag()
+                                      Next
+                                  End Sub)
+            UiThread.IsBackground = True
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim Fehler As Exception = Nothing
+        Using Fertig As New ManualResetEventSlim()
+            Auftraege.Add(Sub()
+                              Try
+                                  Aktion()
+                              Catch ex As Exception
+                                  Fehler = ex
+                              End Try
+                              Fertig.Set()
+                          End Sub)
+            Fertig.Wait()
+        End Using
+        If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
+    End Sub
+
+    ' Lässt die Nachrichtenschleife für Millisekunden laufen (Timer, Ereignisse)
+    Public Sub Warten(ByVal Millisekunden As Integer)
+        Dim Ende As DateTime = DateTime.Now.AddMilliseconds(Millisekunden)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While DateTime.Now < Ende
+    End Sub
+
+    ' Schließt das nächste modale Fenster des Typs T, sobald es offen ist, nach Aktion darin
+    Public Sub BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T))
+        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If TypeOf f Is T AndAlso f.Visible Then
+                                         Uhr.Stop()
+                                         Aktion(CType(f, T))
+                                         Exit For
+                                     End If
+                                 Next
+                             End Sub
+        Uhr.Start()
+    End Sub
+
+    ' Ein leerer Datenordner; die Pfade des Programms zeigen darauf
+    Public Function NeuerDatenordner() As String
+        Dim Ordner As String = Path.Combine(Path.GetTempPath(), "miraTraTest", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.GetDirectoryName(Ordner))
+        loc_miraTra_iniPreSetPath = Ordner
+        loc_miraTra_ini = Ordner & "\miraTra.ini"
+        loc_UpDate_info = Ordner & "\miraTraUpdate.info"
+        Return Ordner
+    End Function
+
+    ' Ein neues Editorfenster (Standardinstanz), geladen wie beim Programmstart
+    Public Function EditorStarten() As EditorFenster
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Hide()
+        Next
+        Global.miraTra.My.MyProject.Forms.EditorFenster = Nothing
+        Dim Editor As EditorFenster = Global.miraTra.My.MyProject.Forms.EditorFenster
+        Editor.Show()
+        Editor.tmr_UpdateCheck.Enabled = False
+        Application.DoEvents()
+        Return Editor
+    End Function
+
+End Module
