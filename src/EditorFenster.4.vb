@@ -68,8 +68,8 @@ Partial Public Class EditorFenster
             UhrAufSchirm2 = INI_Lesen("Uhr", "UhrAufSchirm2", True, loc_miraTra_ini)
             UhrIstAn = INI_Lesen("Uhr", "UhrIstAn", False, loc_miraTra_ini)
 
-            CntDwn_Typ = INI_Lesen("CntDwn", "Typ", True, loc_miraTra_ini)
-            CntDwn_UpDown = INI_Lesen("CntDwn", "UpDown", True, loc_miraTra_ini)
+            CntDwn_Typ = INI_Lesen("CntDwn", "CntDwn_Typ", True, loc_miraTra_ini)
+            CntDwn_UpDown = INI_Lesen("CntDwn", "CntDwn_UpDown", True, loc_miraTra_ini)
             ' -547328 is &HFFF7A600, which is the colour (247, 166, 0).
             CntDwn_Hg = Color.FromArgb(INI_Lesen("CntDwn", "CntDwn_Hg", "-547328", loc_miraTra_ini))
             CntDwn_Vg = Color.FromArgb(INI_Lesen("CntDwn", "CntDwn_Vg", "-10060483", loc_miraTra_ini))

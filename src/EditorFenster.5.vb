@@ -25,8 +25,8 @@ Partial Public Class EditorFenster
                 CntDwn_Preset(A).Links = CInt(INI_Lesen("CntDwnPreset" & A, "Links", "0", loc_miraTra_ini))
                 CntDwn_Preset(A).Oben = CInt(INI_Lesen("CntDwnPreset" & A, "Oben", "0", loc_miraTra_ini))
                 CntDwn_Preset(A).Radius = CInt(INI_Lesen("CntDwnPreset" & A, "Radius", "50", loc_miraTra_ini))
-                CntDwn_Preset(A).Breite = CInt(INI_Lesen("CntDwnPreset" & A, "Oben", "50", loc_miraTra_ini))
-                CntDwn_Preset(A).Hoehe = CInt(INI_Lesen("CntDwnPreset" & A, "Oben", "10", loc_miraTra_ini))
+                CntDwn_Preset(A).Breite = CInt(INI_Lesen("CntDwnPreset" & A, "Breite", "50", loc_miraTra_ini))
+                CntDwn_Preset(A).Hoehe = CInt(INI_Lesen("CntDwnPreset" & A, "Hoehe", "10", loc_miraTra_ini))
                 CntDwn_Preset(A).AufSchirm2 = CBool(INI_Lesen("CntDwnPreset" & A, "AufSchirm2", "true", loc_miraTra_ini))
                 ' Colours are stored as ARGB integers; the default -1 is 0xFFFFFFFF, opaque white.
                 CntDwn_Preset(A).VorderGrund = System.Drawing.Color.FromArgb(CInt(INI_Lesen("CntDwnPreset" & A, "VorderGrund", "-1", loc_miraTra_ini)))
