@@ -44,8 +44,9 @@ Public Module Oberflaeche
         Loop While DateTime.Now < Ende
     End Sub
 
-    ' Schließt das nächste modale Fenster des Typs T, sobald es offen ist, nach Aktion darin
-    Public Sub BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T))
+    ' Führt Aktion im nächsten sichtbaren Fenster des Typs T aus, sobald es offen ist (auch modal);
+    ' der zurückgegebene Timer wird nach dem Schritt des Tests angehalten
+    Public Function BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T)) As System.Windows.Forms.Timer
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler Uhr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
@@ -57,7 +58,8 @@ Public Module Oberflaeche
                                  Next
                              End Sub
         Uhr.Start()
-    End Sub
+        Return Uhr
+    End Function
 
     ' Ein leerer Datenordner; die Pfade des Programms zeigen darauf
     Public Function NeuerDatenordner() As String

@@ -1,0 +1,119 @@
+Imports System.IO
+Imports System.Net
+
+Public Class UpdateTests
+
+    ' Ein kleiner HTTP-Server auf 127.0.0.1, der die Dateien eines Ordners ausliefert
+    Private Shared Function ServerStarten(ByVal Ordner As String) As HttpListener
+        Dim Port As Integer
+        Dim Sucher As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        Sucher.Start()
+        Port = CType(Sucher.LocalEndpoint, IPEndPoint).Port
+        Sucher.Stop()
+        Dim Server As New HttpListener()
+        Server.Prefixes.Add("http://127.0.0.1:" & Port & "/")
+        Server.Start()
+        Dim Bedienen As Action = Nothing
+        Bedienen = Sub()
+                       Server.BeginGetContext(Sub(Ergebnis)
+                                                  Dim Kontext As HttpListenerContext
+                                                  Try
+                                                      Kontext = Server.EndGetContext(Ergebnis)
+                                                  Catch
+                                                      Return
+                                                  End Try
+                                                  Bedienen()
+                                                  Dim Datei As String = Path.Combine(Ordner, Kontext.Request.Url.AbsolutePath.TrimStart("/"c))
+                                                  If File.Exists(Datei) Then
+                                                      Dim Inhalt() As Byte = File.ReadAllBytes(Datei)
+                                                      Kontext.Response.ContentLength64 = Inhalt.Length
+                                                      Kontext.Response.OutputStream.Write(Inhalt, 0, Inhalt.Length)
+                                                  Else
+                                                      Kontext.Response.StatusCode = 404
+                                                  End If
+                                                  Kontext.Response.Close()
+                                              End Sub, Nothing)
+                   End Sub
+        Bedienen()
+        www_UpDate_info = "http://127.0.0.1:" & Port & "/miraTra/miraTraUpdate.info"
+        Return Server
+    End Function
+
+    Private Shared Function StubOrdner() As String
+        Dim Ordner As String = Application.StartupPath
+        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "UpdateServer"))
+            Ordner = Path.GetDirectoryName(Ordner)
+        Loop
+        Return Path.Combine(Ordner, "stubs", "UpdateServer")
+    End Function
+
+    ' Klickt "Updates suchen" in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
+    Private Shared Function UpdatesSuchen() As String
+        Dim Gesehen As String = Nothing
+        Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
+                                        Gesehen = "Update: " & f.rtb_NeueFeatures.Text
+                                        f.btn_Nein.PerformClick()
+                                    End Sub)
+        Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
+                                        Gesehen = "Meldung: " & f.lbl_InfoText.Text
+                                        f.btn_2.PerformClick()
+                                    End Sub)
+        Dim Optionen As OptionenFenster = Global.miraTra.My.MyProject.Forms.OptionenFenster
+        Optionen.Show()
+        Optionen.btn_Updates.PerformClick()
+        Optionen.Hide()
+        Fenster.Stop()
+        Meldung.Stop()
+        Return Gesehen
+    End Function
+
+    <Fact>
+    Public Sub Updates_suchen_zeigt_die_neuen_Funktionen_von_Release_8()
+        Dim Server As HttpListener = ServerStarten(StubOrdner())
+        Try
+            AufUi(Sub()
+                      NeuerDatenordner()
+                      EditorStarten()
+                      Dim Gesehen As String = UpdatesSuchen()
+                      Assert.StartsWith("Update: ", Gesehen)
+                      Assert.Contains("01." & vbTab & "Der Countdown zählt auf Wunsch auch aufwärts.", Gesehen)
+                      Assert.Contains("02." & vbTab & "Uhr-Voreinstellungen", Gesehen)
+                  End Sub)
+        Finally
+            Server.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Updates_suchen_mit_Release_7_meldet_aktuelle_Version()
+        Dim Ordner As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Ordner, "miraTra"))
+        File.WriteAllText(Path.Combine(Ordner, "miraTra", "miraTraUpdate.info"), "[miraTraUpDate]" & vbLf & "Release=7" & vbLf)
+        Dim Server As HttpListener = ServerStarten(Ordner)
+        Try
+            AufUi(Sub()
+                      NeuerDatenordner()
+                      EditorStarten()
+                      Dim Gesehen As String = UpdatesSuchen()
+                      Assert.StartsWith("Meldung: ", Gesehen)
+                      Assert.Contains("auf dem neuesten Stand", Gesehen)
+                  End Sub)
+        Finally
+            Server.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Updates_suchen_ohne_Server_meldet_den_Fehler()
+        Dim Server As HttpListener = ServerStarten(StubOrdner())
+        Server.Close()
+        AufUi(Sub()
+                  NeuerDatenordner()
+                  EditorStarten()
+                  Dim Gesehen As String = UpdatesSuchen()
+                  Assert.StartsWith("Meldung: ", Gesehen)
+                  Assert.Contains("kann nicht feststellen, ob ein neues Update vorliegt", Gesehen)
+              End Sub)
+    End Sub
+
+End Class
