@@ -43,7 +43,7 @@ Partial Public Class EditorFenster
                 btn_bulleton_Click(sender, e)
 
             Case 196834
-                btn_SchriftGroesser_Click(sender, e)
+                btn_SchriftGroesser_Click(btn_SchriftGroesser, e)
 
             Case 131298
                 btn_SchriftKleiner_Click(sender, e)

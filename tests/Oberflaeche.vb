@@ -21,18 +21,30 @@ Public Module Oberflaeche
             UiThread.Start()
         End If
         Dim Fehler As Exception = Nothing
+        Dim Unerwartet As String = Nothing
         Using Fertig As New ManualResetEventSlim()
             Auftraege.Add(Sub()
+                              ' Eine Meldung, die länger als 5 s offen bleibt, hat niemand erwartet: schließen und melden
+                              Dim Wache As New System.Windows.Forms.Timer With {.Interval = 5000}
+                              AddHandler Wache.Tick, Sub()
+                                                         For Each f In Application.OpenForms.OfType(Of sw_MsgBoxForm)().ToList()
+                                                             Unerwartet = f.lbl_InfoText.Text
+                                                             f.Close()
+                                                         Next
+                                                     End Sub
+                              Wache.Start()
                               Try
                                   Aktion()
                               Catch ex As Exception
                                   Fehler = ex
                               End Try
+                              Wache.Dispose()
                               Fertig.Set()
                           End Sub)
             Fertig.Wait()
         End Using
-        If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
+        If Fehler IsNot Nothing Then Throw New Exception(Fehler.ToString(), Fehler)
+        If Unerwartet IsNot Nothing Then Throw New Exception("Unerwartete Meldung: " & Unerwartet)
     End Sub
 
     ' Lässt die Nachrichtenschleife für Millisekunden laufen (Timer, Ereignisse)
@@ -60,6 +72,12 @@ Public Module Oberflaeche
         Uhr.Start()
         Return Uhr
     End Function
+
+    ' Öffnet das Kontextmenü eines Steuerelements, wie es Mono beim Rechtsklick tut (SourceControl gesetzt)
+    Public Sub RechtsklickMenue(ByVal Menue As ContextMenuStrip, ByVal Quelle As Control)
+        GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Menue, {Quelle})
+        Menue.Show(Quelle, New Point(2, 2))
+    End Sub
 
     ' Ein leerer Datenordner; die Pfade des Programms zeigen darauf
     Public Function NeuerDatenordner() As String

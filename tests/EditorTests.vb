@@ -1,0 +1,148 @@
+Imports System.IO
+
+Public Class EditorTests
+
+    Private Shared ReadOnly Markiert As Color = Color.FromArgb(255, 204, 96)
+
+    Private Shared Function Starten(ByVal Text As String) As EditorFenster
+        NeuerDatenordner()
+        Dim Editor As EditorFenster = EditorStarten()
+        Editor.RichEditText.Text = Text
+        Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
+        Editor.RichEditText.SelectionFont = New Font("DejaVu Sans", 12)
+        Return Editor
+    End Function
+
+    <Fact>
+    Public Sub Formatknoepfe_aendern_die_Auswahl()
+        AufUi(Sub()
+                  Dim Editor = Starten("Hallo Welt")
+                  Editor.RichEditText.Select(0, 5)
+                  Editor.btn_fett.PerformClick()
+                  Editor.btn_zentriert.PerformClick()
+                  Editor.btn_SchriftGroesser.PerformClick()
+                  Editor.btn_txtcol3.Focus()
+                  Editor.btn_txtcol3.PerformClick()
+                  Editor.RichEditText.Select(4, 1)
+                  Assert.True(Editor.RichEditText.SelectionFont.Bold)
+                  Assert.Equal(14.0F, Editor.RichEditText.SelectionFont.Size)
+                  Assert.Equal(HorizontalAlignment.Center, Editor.RichEditText.SelectionAlignment)
+                  Assert.Equal(Editor.btn_txtcol3.BackColor.ToArgb(), Editor.RichEditText.SelectionColor.ToArgb())
+                  Assert.Equal(Markiert, Editor.btn_fett.BackColor)
+                  Editor.RichEditText.Select(6, 4)
+                  Assert.False(Editor.RichEditText.SelectionFont.Bold)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Groesser_und_kleiner_klemmen_bei_2_und_96_und_behalten_gemischte_Groessen()
+        AufUi(Sub()
+                  Dim Editor = Starten("abcd")
+                  ini_SchrittSchrift = 10
+                  Editor.RichEditText.Select(0, 2)
+                  Editor.RichEditText.SelectionFont = New Font("DejaVu Sans", 90)
+                  Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
+                  Editor.btn_SchriftGroesser.PerformClick()
+                  Editor.RichEditText.Select(0, 1)
+                  Assert.Equal(96.0F, Editor.RichEditText.SelectionFont.Size)
+                  Editor.RichEditText.Select(3, 1)
+                  Assert.Equal(22.0F, Editor.RichEditText.SelectionFont.Size)
+                  Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
+                  Editor.btn_SchriftKleiner.PerformClick()
+                  Editor.btn_SchriftKleiner.PerformClick()
+                  Editor.btn_SchriftKleiner.PerformClick()
+                  Editor.RichEditText.Select(0, 1)
+                  Assert.Equal(66.0F, Editor.RichEditText.SelectionFont.Size)
+                  Editor.RichEditText.Select(3, 1)
+                  Assert.Equal(2.0F, Editor.RichEditText.SelectionFont.Size)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Stilknopf_schaltet_nur_seinen_Stil_und_Ausrichtung_markiert_nur_einen_Knopf()
+        AufUi(Sub()
+                  Dim Editor = Starten("Text")
+                  Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
+                  Editor.RichEditText.SelectionFont = New Font("DejaVu Sans", 12, FontStyle.Italic Or FontStyle.Underline)
+                  Editor.btn_fett.PerformClick()
+                  Assert.Equal(FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline, Editor.RichEditText.SelectionFont.Style)
+                  Editor.btn_kursiv.PerformClick()
+                  Assert.Equal(FontStyle.Bold Or FontStyle.Underline, Editor.RichEditText.SelectionFont.Style)
+                  Editor.btn_rechts.PerformClick()
+                  Assert.Equal(Markiert, Editor.btn_rechts.BackColor)
+                  Assert.Equal(Color.Transparent, Editor.btn_links.BackColor)
+                  Assert.Equal(Color.Transparent, Editor.btn_zentriert.BackColor)
+                  Assert.Equal(Color.Transparent, Editor.btn_kursiv.BackColor)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tastenkuerzel_formatieren_wie_die_Knoepfe()
+        AufUi(Sub()
+                  Dim Editor = Starten("Text")
+                  Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
+                  Editor.RichEditText.Focus()
+                  ini_SchrittSchrift = 2
+                  For Each Taste In {Keys.Control Or Keys.Shift Or Keys.F, Keys.Control Or Keys.Shift Or Keys.Z, Keys.Control Or Keys.Shift Or Keys.OemBackslash}
+                      Dim Methode = GetType(EditorFenster).GetMethod("RichEditText_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                      Methode.Invoke(Editor, {Editor.RichEditText, New KeyEventArgs(Taste)})
+                  Next
+                  Editor.RichEditText.Select(3, 1)
+                  Assert.True(Editor.RichEditText.SelectionFont.Bold)
+                  Assert.Equal(HorizontalAlignment.Center, Editor.RichEditText.SelectionAlignment)
+                  Assert.Equal(14.0F, Editor.RichEditText.SelectionFont.Size)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Preset_Klick_ersetzt_Text_und_Speichern_schreibt_Datei_und_Tooltip()
+        AufUi(Sub()
+                  Dim Editor = Starten("Neuer Vorgabetext")
+                  Dim Knopf3 As Button = Editor.Controls.OfType(Of Button)().First(Function(b) b.ContextMenuStrip Is Editor.ContextMenuPresets And b.Text = "3")
+                  RechtsklickMenue(Editor.ContextMenuPresets, Knopf3)
+                  Editor.SpeichernToolStripMenuItem.PerformClick()
+                  Editor.ContextMenuPresets.Close()
+                  Assert.Equal("Neuer Vorgabetext", Editor.PreSetToolTips.GetToolTip(Knopf3))
+                  Dim Datei As String = Path.Combine(loc_miraTra_iniPreSetPath, "PreSet3.rtf")
+                  Assert.Contains("Neuer Vorgabetext", File.ReadAllText(Datei))
+                  Dim Knopf1 As Button = Editor.Controls.OfType(Of Button)().First(Function(b) b.ContextMenuStrip Is Editor.ContextMenuPresets And b.Text = "1")
+                  Knopf1.PerformClick()
+                  Assert.Equal("Guten Tag und herzlich willkommen!", Editor.RichEditText.Text.Trim())
+                  Editor.RichEditText.Text = "   "
+                  RechtsklickMenue(Editor.ContextMenuPresets, Knopf1)
+                  Editor.SpeichernToolStripMenuItem.PerformClick()
+                  Editor.ContextMenuPresets.Close()
+                  Assert.Equal("{leer}", Editor.PreSetToolTips.GetToolTip(Knopf1))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rechtsklick_verkleinert_und_Escape_stellt_wieder_her()
+        AufUi(Sub()
+                  Dim Editor = Starten("Text")
+                  Dim Groesse As Size = Editor.Size
+                  Dim Methode = GetType(EditorFenster).GetMethod("RichEditText_MouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                  Methode.Invoke(Editor, {Editor.RichEditText, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+                  Assert.Equal(Editor.PaddingBox.Size, Editor.Size)
+                  Assert.False(Editor.btn_zu.Visible)
+                  Dim Taste = GetType(EditorFenster).GetMethod("RichEditText_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                  Taste.Invoke(Editor, {Editor.RichEditText, New KeyEventArgs(Keys.Escape)})
+                  Assert.Equal(Groesse, Editor.Size)
+                  Assert.True(Editor.btn_zu.Visible)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Immer_im_Vordergrund_schaltet_TopMost_und_Knopffarbe()
+        AufUi(Sub()
+                  Dim Editor = Starten("Text")
+                  Editor.btn_Vordergrund.PerformClick()
+                  Assert.True(Editor.TopMost)
+                  Assert.Equal(Color.FromArgb(190, 208, 160), Editor.btn_Vordergrund.BackColor)
+                  Editor.btn_Vordergrund.PerformClick()
+                  Assert.False(Editor.TopMost)
+                  Assert.Equal(Color.FromArgb(102, 125, 61), Editor.btn_Vordergrund.BackColor)
+              End Sub)
+    End Sub
+
+End Class
