@@ -251,6 +251,7 @@ Module Module1
         ZielSeitenVh = EditorFenster.RichEditText.Width / EditorFenster.RichEditText.Height
         Posi_MPDiagSV(eZettelFenster, ZielDiagonale, AltMitte, ZielSeitenVh)
         eZettelFenster.RichInfo.Rtf = EditorFenster.RichEditText.Rtf
+        eZettelFenster.RichInfo_TextChanged(eZettelFenster.RichInfo, EventArgs.Empty) ' Mono meldet TextChanged nicht, wenn Rtf gesetzt wird
         eZettelFenster.BackColor = EditorFenster.RichEditText.BackColor
         eZettelFenster.RichInfo.BackColor = EditorFenster.RichEditText.BackColor
         Zoom_eZettel = BarToZoom(EditorFenster.gTBar_Zom.Value)

@@ -101,7 +101,7 @@ Partial Public Class eZettelFenster
 
 #Region "Zeit  im Editor suchen und umrahmen"
 
-    Private Sub RichInfo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichInfo.TextChanged
+    Friend Sub RichInfo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichInfo.TextChanged
         On Error Resume Next
         AusZeit = ZeitangabeSuchen(Me.RichInfo.Text)
         If AusZeit <> "0" Then
@@ -142,7 +142,7 @@ Partial Public Class eZettelFenster
                 MinuteAusZeit -= 60
                 StundeAusZeit += 1
             End If
-            If StundeAusZeit <= DateAndTime.Now.Hour And MinuteAusZeit <= DateAndTime.Now.Minute Then
+            If StundeAusZeit * 60 + MinuteAusZeit <= DateAndTime.Now.Hour * 60 + DateAndTime.Now.Minute Then
                 ' The timer is stopped before hiding so no further tick runs; the editor's show
                 ' button and btn_akt are switched to the hidden state.
                 tmr_miraTraAutoAus.Enabled = False

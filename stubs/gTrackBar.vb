@@ -196,12 +196,13 @@ Namespace gTrackBar
         End Sub
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            ' Erst MouseDown melden, dann den Wert setzen: die Handler merken sich beim Drücken den Ausgangszustand
+            MyBase.OnMouseDown(e)
             If e.Button = MouseButtons.Left Then
                 Focus()
                 MausGedrueckt = True
                 WertAusPunkt(e.Location)
             End If
-            MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)

@@ -83,9 +83,8 @@ Public Class EditorTests
                   Editor.RichEditText.Select(0, Editor.RichEditText.TextLength)
                   Editor.RichEditText.Focus()
                   ini_SchrittSchrift = 2
-                  For Each Taste In {Keys.Control Or Keys.Shift Or Keys.F, Keys.Control Or Keys.Shift Or Keys.Z, Keys.Control Or Keys.Shift Or Keys.OemBackslash}
-                      Dim Methode = GetType(EditorFenster).GetMethod("RichEditText_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                      Methode.Invoke(Editor, {Editor.RichEditText, New KeyEventArgs(Taste)})
+                  For Each Tasten In {Keys.Control Or Keys.Shift Or Keys.F, Keys.Control Or Keys.Shift Or Keys.Z, Keys.Control Or Keys.Shift Or Keys.OemBackslash}
+                      Taste(Editor.RichEditText, Tasten)
                   Next
                   Editor.RichEditText.Select(3, 1)
                   Assert.True(Editor.RichEditText.SelectionFont.Bold)
@@ -121,12 +120,10 @@ Public Class EditorTests
         AufUi(Sub()
                   Dim Editor = Starten("Text")
                   Dim Groesse As Size = Editor.Size
-                  Dim Methode = GetType(EditorFenster).GetMethod("RichEditText_MouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                  Methode.Invoke(Editor, {Editor.RichEditText, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+                  Klick(Editor.RichEditText, MouseButtons.Right, 5, 5)
                   Assert.Equal(Editor.PaddingBox.Size, Editor.Size)
                   Assert.False(Editor.btn_zu.Visible)
-                  Dim Taste = GetType(EditorFenster).GetMethod("RichEditText_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                  Taste.Invoke(Editor, {Editor.RichEditText, New KeyEventArgs(Keys.Escape)})
+                  Taste(Editor.RichEditText, Keys.Escape)
                   Assert.Equal(Groesse, Editor.Size)
                   Assert.True(Editor.btn_zu.Visible)
               End Sub)

@@ -79,6 +79,19 @@ Public Module Oberflaeche
         Menue.Show(Quelle, New Point(2, 2))
     End Sub
 
+    ' Ein Tastendruck auf einem Steuerelement, wie ihn Windows Forms meldet (KeyDown-Ereignis)
+    Public Sub Taste(ByVal Ziel As Control, ByVal Tasten As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {New KeyEventArgs(Tasten)})
+    End Sub
+
+    ' Ein Mausklick (Drücken und Loslassen) an der Stelle x, y eines Steuerelements
+    Public Sub Klick(ByVal Ziel As Control, ByVal Knopf As MouseButtons, ByVal x As Integer, ByVal y As Integer)
+        Dim Art As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim Maus As New MouseEventArgs(Knopf, 1, x, y, 0)
+        Ziel.GetType().GetMethod("OnMouseDown", Art).Invoke(Ziel, {Maus})
+        Ziel.GetType().GetMethod("OnMouseUp", Art).Invoke(Ziel, {Maus})
+    End Sub
+
     ' Ein leerer Datenordner; die Pfade des Programms zeigen darauf
     Public Function NeuerDatenordner() As String
         Dim Ordner As String = Path.Combine(Path.GetTempPath(), "miraTraTest", Guid.NewGuid().ToString("N"))
