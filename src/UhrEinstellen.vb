@@ -609,7 +609,8 @@ L0:   ' Error handling
       Dim PresetIx As Integer
 
       UhrPresetAkt = cmb_UhrPresets.SelectedIndex
-      If Not LaedtUhrEinstellungen Then
+      ' Mono meldet auch das Entfernen des gewählten Eintrags, dann mit Index -1
+      If Not LaedtUhrEinstellungen And UhrPresetAkt >= 0 Then
          PresetIx = UhrPresetAkt
          UhrPosLinks = UhrPreset(PresetIx).Links
          UhrPosOben = UhrPreset(PresetIx).Oben
