@@ -726,7 +726,8 @@ Public Class CntDwnOptionen
     Private Sub cmb_CntDwnPresets_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles cmb_CntDwnPresets.SelectedIndexChanged
         Dim x As integer
         CntDwnPresetAkt = cmb_CntDwnPresets.SelectedIndex
-        If LaedtCntDwnEinstellungen = False Then
+        ' Mono meldet auch das Entfernen des gewählten Eintrags, dann mit Index -1
+        If LaedtCntDwnEinstellungen = False And CntDwnPresetAkt >= 0 Then
             x = CntDwnPresetAkt
             With CntDwn_Preset(x)
 

@@ -80,9 +80,23 @@ Public Module Oberflaeche
     End Sub
 
     ' Ein Tastendruck auf einem Steuerelement, wie ihn Windows Forms meldet (KeyDown-Ereignis)
-    Public Sub Taste(ByVal Ziel As Control, ByVal Tasten As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {New KeyEventArgs(Tasten)})
-    End Sub
+    Public Function Taste(ByVal Ziel As Control, ByVal Tasten As Keys) As KeyEventArgs
+        Taste = New KeyEventArgs(Tasten)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {Taste})
+    End Function
+
+    ' Was der Ton-Stellvertreter (mciSendString) während Aktion auf die Standardfehlerausgabe schreibt
+    Public Function TonBefehle(ByVal Aktion As Action) As String
+        Dim Alt As IO.TextWriter = Console.Error
+        Dim Mitschrift As New IO.StringWriter()
+        Console.SetError(Mitschrift)
+        Try
+            Aktion()
+        Finally
+            Console.SetError(Alt)
+        End Try
+        Return Mitschrift.ToString()
+    End Function
 
     ' Ein Mausklick (Drücken und Loslassen) an der Stelle x, y eines Steuerelements
     Public Sub Klick(ByVal Ziel As Control, ByVal Knopf As MouseButtons, ByVal x As Integer, ByVal y As Integer)
