@@ -538,7 +538,7 @@ Partial Public Class EditorFenster
     ''' </summary>
     Private Sub Wiederherstellen()
         NotifyStatus = False
-        Me.ShowInTaskbar = True
+        Me.Show()
         NotifyIcon1.Visible = False
         tmr_BackToPPT.Enabled = True
         EditorZeitgeber = 0
@@ -608,7 +608,7 @@ Partial Public Class EditorFenster
         ' Hides the editor in the tray. The idle timer stays off until Wiederherstellen.
         NotifyStatus = True
         Me.WindowState = FormWindowState.Minimized
-        Me.ShowInTaskbar = False
+        Me.Hide() ' statt ShowInTaskbar = False: Mono baut dafür das Fenster neu und zeichnet es danach falsch
         NotifyIcon1.Visible = True
         tmr_BackToPPT.Enabled = False
 

@@ -85,6 +85,13 @@ Public Module Oberflaeche
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {Taste})
     End Function
 
+    ' Ein getipptes Zeichen: erst KeyDown, dann KeyPress, wie Windows Forms sie meldet
+    Public Function Tippen(ByVal Ziel As Control, ByVal Tasten As Keys, ByVal Zeichen As Char) As KeyPressEventArgs
+        Taste(Ziel, Tasten)
+        Tippen = New KeyPressEventArgs(Zeichen)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {Tippen})
+    End Function
+
     ' Was der Ton-Stellvertreter (mciSendString) während Aktion auf die Standardfehlerausgabe schreibt
     Public Function TonBefehle(ByVal Aktion As Action) As String
         Dim Alt As IO.TextWriter = Console.Error

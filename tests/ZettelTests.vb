@@ -87,14 +87,15 @@ Public Class ZettelTests
         AufUi(Sub()
                   iW1AutoAus = True
                   iW1AutoAusZeit = 0
-                  Dim Editor = ZettelZeigen("Ende um " & Uhrzeit(3) & " Uhr")
+                  Dim Jetzt As DateTime = DateTime.Now
+                  Dim Editor = ZettelZeigen("Ende um " & Uhrzeit(Math.Min(3, 1439 - Jetzt.Hour * 60 - Jetzt.Minute)) & " Uhr")
                   Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
                   Assert.True(Zettel.tmr_miraTraAutoAus.Enabled)
                   Zettel.tmr_miraTraAutoAus.Interval = 50
                   Warten(300)
                   Assert.True(Zettel.Visible)
-                  ' vor 59 Minuten: die Stunde ist kleiner, die Minute meist größer als jetzt
-                  Editor.RichEditText.Text = "Ende um " & Uhrzeit(-59) & " Uhr"
+                  ' vor 59 Minuten: die Stunde ist kleiner, die Minute meist größer als jetzt (nicht über Mitternacht zurück)
+                  Editor.RichEditText.Text = "Ende um " & Uhrzeit(If(Jetzt.Hour > 0, -59, -Jetzt.Minute)) & " Uhr"
                   Editor.btn_akt.PerformClick()
                   Warten(300)
                   Assert.False(Zettel.Visible)
