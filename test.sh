@@ -16,4 +16,4 @@ fi
 export MONO_IOMAP=all
 export HOME=$(mktemp -d)
 export PATH="$PWD/stubs/bin:$PATH"
-mono "$out/xunit.console.exe" "$out/miraTra.Tests.dll" -parallel none "$@"
+timeout 900 mono "$out/xunit.console.exe" "$out/miraTra.Tests.dll" -parallel none "$@"

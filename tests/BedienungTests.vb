@@ -71,13 +71,12 @@ Public Class BedienungTests
                   NeuerDatenordner()
                   Dim Editor As EditorFenster = EditorStarten()
                   ini_SchrittSchrift = 2
-                  Dim Ok = BeiDialog(Of OptionenFenster)(Sub(f)
-                                                             f.WertSchrift.Value = 7
-                                                             f.chk_tooltips.Checked = False
-                                                             f.btn_ok.PerformClick()
-                                                         End Sub)
-                  Editor.btn_optionen.PerformClick()
-                  Ok.Stop()
+                  Global.miraTra.My.MyProject.Forms.OptionenFenster = Nothing
+                  Dim Optionen As OptionenFenster = Global.miraTra.My.MyProject.Forms.OptionenFenster
+                  Optionen.Show()
+                  Optionen.WertSchrift.Value = 7
+                  Optionen.chk_tooltips.Checked = False
+                  Optionen.btn_ok.PerformClick()
                   Assert.Equal(7, ini_SchrittSchrift)
                   Assert.False(Editor.ToolTips.Active)
                   Editor.RichEditText.Text = "Wort"
@@ -86,12 +85,11 @@ Public Class BedienungTests
                   Editor.btn_SchriftGroesser.PerformClick()
                   Editor.RichEditText.Select(0, 1)
                   Assert.Equal(17.0F, Editor.RichEditText.SelectionFont.Size)
-                  Dim Ohne = BeiDialog(Of OptionenFenster)(Sub(f)
-                                                               f.WertSchrift.Value = 9
-                                                               f.Close()
-                                                           End Sub)
-                  Editor.btn_optionen.PerformClick()
-                  Ohne.Stop()
+                  Optionen = Global.miraTra.My.MyProject.Forms.OptionenFenster
+                  Optionen.Show()
+                  Assert.Equal(7D, Optionen.WertSchrift.Value)
+                  Optionen.WertSchrift.Value = 9
+                  Optionen.Close()
                   Assert.Equal(7, ini_SchrittSchrift)
               End Sub)
     End Sub

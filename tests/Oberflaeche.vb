@@ -60,11 +60,20 @@ Public Module Oberflaeche
     ' der zurückgegebene Timer wird nach dem Schritt des Tests angehalten
     Public Function BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T)) As System.Windows.Forms.Timer
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 100}
+        Dim Gesehen As Form = Nothing, Ticks As Integer
+        ' Erst nach drei Ticks handeln: Mono pumpt schon beim Einblenden Nachrichten, bevor die modale Schleife läuft
         AddHandler Uhr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms
                                      If TypeOf f Is T AndAlso f.Visible Then
-                                         Uhr.Stop()
-                                         Aktion(CType(f, T))
+                                         If f IsNot Gesehen Then
+                                             Gesehen = f
+                                             Ticks = 0
+                                         ElseIf Ticks < 2 Then
+                                             Ticks += 1
+                                         Else
+                                             Uhr.Stop()
+                                             Aktion(CType(f, T))
+                                         End If
                                          Exit For
                                      End If
                                  Next
