@@ -28,10 +28,13 @@ Public Class StartTests
                   Dim Ini As String = File.ReadAllText(Path.Combine(Application.StartupPath, "miraTra.ini"))
                   Ini = Ini.Replace("SchrittSchrift=2", "SchrittSchrift=5").Replace("iW1Bg=-64", "iW1Bg=" & Color.LightBlue.ToArgb())
                   File.WriteAllText(Path.Combine(Ordner, "miraTra.ini"), Ini)
+                  File.WriteAllText(Path.Combine(Ordner, "PreSet2.rtf"), "{\rtf1\ansi }")
                   Dim Editor As EditorFenster = EditorStarten()
+                  Assert.Equal("{leer}", Editor.PreSetToolTips.GetToolTip(PresetKnopf(Editor, 2)))
                   Assert.Equal(5, ini_SchrittSchrift)
                   Assert.Equal(Color.LightBlue.ToArgb(), Editor.RichEditText.BackColor.ToArgb())
                   Assert.False(File.Exists(Path.Combine(Ordner, "PreSet1.rtf")))
+                  Assert.Equal("", Editor.PreSetToolTips.GetToolTip(PresetKnopf(Editor, 1)))
               End Sub)
     End Sub
 

@@ -47,8 +47,10 @@ Public Class UpdateTests
         Return Path.Combine(Ordner, "stubs", "UpdateServer")
     End Function
 
-    ' Klickt "Updates suchen" in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
+    ' Startet den Editor, klickt "Updates suchen" in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
     Private Shared Function UpdatesSuchen() As String
+        NeuerDatenordner()
+        EditorStarten()
         Dim Gesehen As String = Nothing
         Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
                                         Gesehen = "Update: " & f.rtb_NeueFeatures.Text
@@ -72,8 +74,6 @@ Public Class UpdateTests
         Dim Server As HttpListener = ServerStarten(StubOrdner())
         Try
             AufUi(Sub()
-                      NeuerDatenordner()
-                      EditorStarten()
                       Dim Gesehen As String = UpdatesSuchen()
                       Assert.StartsWith("Update: ", Gesehen)
                       Assert.Contains("01." & vbTab & "Der Countdown zählt auf Wunsch auch aufwärts.", Gesehen)
@@ -92,8 +92,6 @@ Public Class UpdateTests
         Dim Server As HttpListener = ServerStarten(Ordner)
         Try
             AufUi(Sub()
-                      NeuerDatenordner()
-                      EditorStarten()
                       Dim Gesehen As String = UpdatesSuchen()
                       Assert.StartsWith("Meldung: ", Gesehen)
                       Assert.Contains("auf dem neuesten Stand", Gesehen)
@@ -108,8 +106,6 @@ Public Class UpdateTests
         Dim Server As HttpListener = ServerStarten(StubOrdner())
         Server.Close()
         AufUi(Sub()
-                  NeuerDatenordner()
-                  EditorStarten()
                   Dim Gesehen As String = UpdatesSuchen()
                   Assert.StartsWith("Meldung: ", Gesehen)
                   Assert.Contains("kann nicht feststellen, ob ein neues Update vorliegt", Gesehen)
