@@ -126,6 +126,7 @@ Partial Public Class EditorFenster
                                                               ByVal e As System.EventArgs) _
         Handles combo_SchriftGroesse.SelectionChangeCommitted
         ModusSchriftGroessenAEnderung = "Vorwahl"
+        combo_SchriftGroesse_TextChanged(sender, e) ' Mono meldet TextChanged schon vor SelectionChangeCommitted
     End Sub
 
 

@@ -94,6 +94,21 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub Groessenliste_und_Schriftliste_setzen_die_Auswahl()
+        AufUi(Sub()
+                  Dim Editor = Starten("Text")
+                  Editor.RichEditText.Select(0, 4)
+                  Dim Liste As ComboBox = Editor.combo_SchriftGroesse
+                  Liste.SelectedIndex = Liste.Items.IndexOf("36")
+                  GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Liste, {EventArgs.Empty})
+                  Editor.RichEditText.Select(0, 4)
+                  Assert.Equal(36.0F, Editor.RichEditText.SelectionFont.Size)
+                  Editor.combo_Schriften.SelectedItem = "DejaVu Serif"
+                  Assert.Equal("DejaVu Serif", Editor.RichEditText.SelectionFont.Name)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Preset_Klick_ersetzt_Text_und_Speichern_schreibt_Datei_und_Tooltip()
         AufUi(Sub()
                   Dim Editor = Starten("Neuer Vorgabetext")
