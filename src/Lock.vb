@@ -11,6 +11,7 @@ Public Class Lock
         btn_LockOk.Top = tb_pwLock.Top + 30
         tb_pwLock.Text = ""
         tb_pwLock.Focus()
+        SperreAufgehoben = False
     End Sub
 
     ' Nur das richtige Passwort hebt die Sperre auf, sonst Feld leeren und gesperrt bleiben
