@@ -47,41 +47,43 @@ Public Class UpdateTests
         Return Path.Combine(Ordner, "stubs", "UpdateServer")
     End Function
 
-    ' Startet den Editor, klickt "Updates suchen" in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
-    Private Shared Function UpdatesSuchen() As String
-        NeuerDatenordner()
-        EditorStarten()
+    ' Startet den Server (läuft er nicht, ist der Port gleich wieder zu) und den Editor, klickt "Updates suchen"
+    ' in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
+    Private Shared Function UpdatesSuchen(ByVal ServerOrdner As String, ByVal ServerLaeuft As Boolean) As String
         Dim Gesehen As String = Nothing
-        Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
-                                        Gesehen = "Update: " & f.rtb_NeueFeatures.Text
-                                        f.btn_Nein.PerformClick()
-                                    End Sub)
-        Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
-                                        Gesehen = "Meldung: " & f.lbl_InfoText.Text
-                                        f.btn_2.PerformClick()
-                                    End Sub)
-        Dim Optionen As OptionenFenster = Global.miraTra.My.MyProject.Forms.OptionenFenster
-        Optionen.Show()
-        Optionen.btn_Updates.PerformClick()
-        Optionen.Hide()
-        Fenster.Stop()
-        Meldung.Stop()
+        Dim Server As HttpListener = ServerStarten(ServerOrdner)
+        If Not ServerLaeuft Then Server.Close()
+        Try
+            AufUi(Sub()
+                      NeuerDatenordner()
+                      EditorStarten()
+                      Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
+                                                                    Gesehen = "Update: " & f.rtb_NeueFeatures.Text
+                                                                    f.btn_Nein.PerformClick()
+                                                                End Sub)
+                      Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
+                                                                    Gesehen = "Meldung: " & f.lbl_InfoText.Text
+                                                                    f.btn_2.PerformClick()
+                                                                End Sub)
+                      Dim Optionen As OptionenFenster = Global.miraTra.My.MyProject.Forms.OptionenFenster
+                      Optionen.Show()
+                      Optionen.btn_Updates.PerformClick()
+                      Optionen.Hide()
+                      Fenster.Stop()
+                      Meldung.Stop()
+                  End Sub)
+        Finally
+            Server.Close()
+        End Try
         Return Gesehen
     End Function
 
     <Fact>
     Public Sub Updates_suchen_zeigt_die_neuen_Funktionen_von_Release_8()
-        Dim Server As HttpListener = ServerStarten(StubOrdner())
-        Try
-            AufUi(Sub()
-                      Dim Gesehen As String = UpdatesSuchen()
-                      Assert.StartsWith("Update: ", Gesehen)
-                      Assert.Contains("01." & vbTab & "Der Countdown zählt auf Wunsch auch aufwärts.", Gesehen)
-                      Assert.Contains("02." & vbTab & "Uhr-Voreinstellungen", Gesehen)
-                  End Sub)
-        Finally
-            Server.Close()
-        End Try
+        Dim Gesehen As String = UpdatesSuchen(StubOrdner(), True)
+        Assert.StartsWith("Update: ", Gesehen)
+        Assert.Contains("01." & vbTab & "Der Countdown zählt auf Wunsch auch aufwärts.", Gesehen)
+        Assert.Contains("02." & vbTab & "Uhr-Voreinstellungen", Gesehen)
     End Sub
 
     <Fact>
@@ -89,27 +91,16 @@ Public Class UpdateTests
         Dim Ordner As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Ordner, "miraTra"))
         File.WriteAllText(Path.Combine(Ordner, "miraTra", "miraTraUpdate.info"), "[miraTraUpDate]" & vbLf & "Release=7" & vbLf)
-        Dim Server As HttpListener = ServerStarten(Ordner)
-        Try
-            AufUi(Sub()
-                      Dim Gesehen As String = UpdatesSuchen()
-                      Assert.StartsWith("Meldung: ", Gesehen)
-                      Assert.Contains("auf dem neuesten Stand", Gesehen)
-                  End Sub)
-        Finally
-            Server.Close()
-        End Try
+        Dim Gesehen As String = UpdatesSuchen(Ordner, True)
+        Assert.StartsWith("Meldung: ", Gesehen)
+        Assert.Contains("auf dem neuesten Stand", Gesehen)
     End Sub
 
     <Fact>
     Public Sub Updates_suchen_ohne_Server_meldet_den_Fehler()
-        Dim Server As HttpListener = ServerStarten(StubOrdner())
-        Server.Close()
-        AufUi(Sub()
-                  Dim Gesehen As String = UpdatesSuchen()
-                  Assert.StartsWith("Meldung: ", Gesehen)
-                  Assert.Contains("kann nicht feststellen, ob ein neues Update vorliegt", Gesehen)
-              End Sub)
+        Dim Gesehen As String = UpdatesSuchen(StubOrdner(), False)
+        Assert.StartsWith("Meldung: ", Gesehen)
+        Assert.Contains("kann nicht feststellen, ob ein neues Update vorliegt", Gesehen)
     End Sub
 
 End Class
