@@ -152,6 +152,7 @@ Partial Public Class EditorFenster
             CntDwn_SignalDatei = "dingdong.mp3"
             CntDwnPresetAnzahl = 0
             CntDwnPresetAkt = 0
+            CntDwn_FarbeZeit = Color.White
             CntDwn_Opacity = 100  'Opacity
 
             UpDatesPruefen = True

@@ -15,7 +15,7 @@ Public Class UpdateFenster
 
     Private Sub Update_Load(ByVal sender As System.Object, _
                                      ByVal e As System.EventArgs) Handles MyBase.Load
-        chk_keineUpdatePrf.Checked = UpDatesPruefen
+        chk_keineUpdatePrf.Checked = Not UpDatesPruefen
         If System.IO.File.Exists(loc_UpDate_info) Then
             NewRelease = INI_Lesen("miraTraUpDate", "Release", "0", loc_UpDate_info)
             SetupDateiName = INI_Lesen("miraTraUpDate", "SetupDateiNameAktuell", "0", loc_UpDate_info)
@@ -45,6 +45,7 @@ Public Class UpdateFenster
             Next
 
 
+            rtb_NeueFeatures.Clear() ' Mono ersetzt mit SelectAll und SelectedText den alten Text nicht
             rtb_NeueFeatures.SelectAll()
             rtb_NeueFeatures.SelectionTabs() = New Integer() {20}
             rtb_NeueFeatures.SelectionIndent() = 5
@@ -61,7 +62,7 @@ Public Class UpdateFenster
     End Sub
 
     Private Sub chk_keineUpdatePrf_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_keineUpdatePrf.CheckedChanged
-        UpDatesPruefen = chk_keineUpdatePrf.Checked
+        UpDatesPruefen = Not chk_keineUpdatePrf.Checked
     End Sub
 
     Private Sub btn_HoPa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_HoPa.Click

@@ -17,6 +17,7 @@ Public Class StartTests
                   Assert.Contains("Willkommen bei miraTra", Editor.RichEditText.Text)
                   Assert.Equal("Guten Tag und herzlich willkommen!", Editor.PreSetToolTips.GetToolTip(PresetKnopf(Editor, 1)).Trim())
                   Assert.Equal("Vielen Dank!", Editor.PreSetToolTips.GetToolTip(PresetKnopf(Editor, 9)).Trim())
+                  Assert.Equal(255, CntDwn_FarbeZeit.A)
               End Sub)
     End Sub
 

@@ -47,9 +47,12 @@ Public Class UpdateTests
         Return Path.Combine(Ordner, "stubs", "UpdateServer")
     End Function
 
-    ' Startet den Server (läuft er nicht, ist der Port gleich wieder zu) und den Editor, klickt "Updates suchen"
-    ' in Optionen und gibt den Text des Fensters zurück, das sich darauf öffnet
-    Private Shared Function UpdatesSuchen(ByVal ServerOrdner As String, ByVal ServerLaeuft As Boolean) As String
+    ' Haken "nicht mehr automatisch nach Updates suchen" bei jedem Öffnen des Update-Fensters (danach gesetzt)
+    Private Shared Haken As New List(Of Boolean)
+
+    ' Startet den Server (läuft er nicht, ist der Port gleich wieder zu) und den Editor, klickt Mal-mal "Updates
+    ' suchen" in Optionen und gibt den Text des Fensters zurück, das sich zuletzt darauf öffnet
+    Private Shared Function UpdatesSuchen(ByVal ServerOrdner As String, ByVal ServerLaeuft As Boolean, Optional ByVal Mal As Integer = 1) As String
         Dim Gesehen As String = Nothing
         Dim Server As HttpListener = ServerStarten(ServerOrdner)
         If Not ServerLaeuft Then Server.Close()
@@ -57,20 +60,25 @@ Public Class UpdateTests
             AufUi(Sub()
                       NeuerDatenordner()
                       EditorStarten()
-                      Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
-                                                                    Gesehen = "Update: " & f.rtb_NeueFeatures.Text
-                                                                    f.btn_Nein.PerformClick()
-                                                                End Sub)
-                      Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
-                                                                    Gesehen = "Meldung: " & f.lbl_InfoText.Text
-                                                                    f.btn_2.PerformClick()
-                                                                End Sub)
+                      Haken.Clear()
                       Dim Optionen As OptionenFenster = Global.miraTra.My.MyProject.Forms.OptionenFenster
                       Optionen.Show()
-                      Optionen.btn_Updates.PerformClick()
+                      For i As Integer = 1 To Mal
+                          Dim Fenster = BeiDialog(Of UpdateFenster)(Sub(f)
+                                                                        Gesehen = "Update: " & f.rtb_NeueFeatures.Text
+                                                                        Haken.Add(f.chk_keineUpdatePrf.Checked)
+                                                                        f.chk_keineUpdatePrf.Checked = True
+                                                                        f.btn_Nein.PerformClick()
+                                                                    End Sub)
+                          Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
+                                                                        Gesehen = "Meldung: " & f.lbl_InfoText.Text
+                                                                        f.btn_2.PerformClick()
+                                                                    End Sub)
+                          Optionen.btn_Updates.PerformClick()
+                          Fenster.Stop()
+                          Meldung.Stop()
+                      Next
                       Optionen.Hide()
-                      Fenster.Stop()
-                      Meldung.Stop()
                   End Sub)
         Finally
             Server.Close()
@@ -80,10 +88,15 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub Updates_suchen_zeigt_die_neuen_Funktionen_von_Release_8()
-        Dim Gesehen As String = UpdatesSuchen(StubOrdner(), True)
+        Dim Gesehen As String = UpdatesSuchen(StubOrdner(), True, 2)
         Assert.StartsWith("Update: ", Gesehen)
         Assert.Contains("01." & vbTab & "Der Countdown zählt auf Wunsch auch aufwärts.", Gesehen)
         Assert.Contains("02." & vbTab & "Uhr-Voreinstellungen", Gesehen)
+        ' Beim zweiten Öffnen steht jede Neuerung noch einmal, nicht zweimal
+        Assert.Single(Split(Gesehen, "Der Countdown zählt").Skip(1))
+        ' Der Haken heißt "nicht mehr suchen": erst leer, gesetzt schaltet er die Prüfung ab
+        Assert.Equal({False, True}, Haken)
+        Assert.False(UpDatesPruefen)
     End Sub
 
     <Fact>
