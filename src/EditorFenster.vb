@@ -62,17 +62,4 @@ Partial Public Class EditorFenster
     Private AEMod As Short                     'Ist AEMod = 42 ist die Dateneingabe sichtbar, bei AEMod = 0 ausgeblendet.
     Private GAER As System.Drawing.Bitmap, g_GAER As System.Drawing.Graphics
 
-
-    ''' <summary>
-    ''' The first parameter is the window class name. Passing IntPtr.Zero there matches by title
-    ''' alone. The result is IntPtr.Zero when no top-level window has that title. Auto selects the
-    ''' Unicode entry point and marshals the string to match.
-    ''' </summary>
-    Public Declare Auto Function FindWindow Lib "USER32.DLL" (ByVal zero As IntPtr, ByVal lpWindowName As String) As IntPtr
-
-    ''' <summary>
-    ''' Windows may refuse to change the foreground window, for example when the calling process did
-    ''' not receive the last input. A result of False means the window was not brought forward.
-    ''' </summary>
-    Public Declare Auto Function SetForegroundWindow Lib "USER32.DLL" (ByVal hWnd As IntPtr) As Boolean
 End Class

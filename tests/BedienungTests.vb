@@ -156,8 +156,19 @@ Public Class BedienungTests
                       Warten(60)
                   Next
                   Assert.True(Editor.tmr_BackToPPT.Enabled)
-                  Warten(500)
-                  Assert.False(Editor.tmr_BackToPPT.Enabled)
+                  ' PowerPoint ist das Gastprogramm: ein Prozess namens POWERPNT steht dafür
+                  Dim Ordner As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+                  Directory.CreateDirectory(Ordner)
+                  File.Copy("/bin/sleep", Path.Combine(Ordner, "POWERPNT"))
+                  Dim Ppt As Process = Process.Start(Path.Combine(Ordner, "POWERPNT"), "60")
+                  Try
+                      Dim Gesehen As String = TonBefehle(Sub() Warten(500))
+                      Assert.False(Editor.tmr_BackToPPT.Enabled)
+                      Assert.Contains("FindWindow: " & Ppt.MainWindowTitle & vbLf & "SetForegroundWindow: 0", Gesehen)
+                      Assert.True(Editor.Visible)
+                  Finally
+                      Ppt.Kill()
+                  End Try
                   ZurueckZuPPT = False
                   Editor.tmr_BackToPPT.Enabled = True
                   Warten(500)
