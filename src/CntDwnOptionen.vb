@@ -330,7 +330,6 @@ Public Class CntDwnOptionen
 
     Private Sub nud_CntDwnGroesse_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nud_CntDwnGroesse.ValueChanged
 
-        'wirkt noch nicht, obwohl code scheinbar richtig
         CountDown.Width = (CntDwn_Radius * 2) + 2
         CountDown.Height = (CntDwn_Radius * 2) + 2
 
@@ -359,6 +358,7 @@ Public Class CntDwnOptionen
             nud_CntDwnGroesse.Value = CntDwn_Radius
         End If
 
+        CountDown.CntDwn_Anzeigen()
         CountDown.CntDwn_Anzeigen()
     End Sub
 
@@ -507,7 +507,7 @@ Public Class CntDwnOptionen
                 .Radius = CntDwn_Radius
                 .Breite = CntDwn_Breite
                 .Hoehe = CntDwn_Hoehe
-                .AufSchirm2 = UhrAufSchirm2
+                .AufSchirm2 = CntDwnAufSchirm2
                 .VorderGrund = CntDwn_Vg
                 .HinterGrund = CntDwn_Hg
                 .Rahmen = CntDwn_Rahmen
@@ -635,6 +635,8 @@ Public Class CntDwnOptionen
 
             End Select
 
+            If CntDwnPresetAkt = x Then CntDwnPresetAkt = -1
+            If CntDwnPresetAkt > x Then CntDwnPresetAkt = CntDwnPresetAkt - 1
             ' The combo item is removed after the array is rebuilt, so item indexes still match
             ' array indexes.
             cmb_CntDwnPresets.Items.RemoveAt(x)
@@ -874,7 +876,6 @@ Public Class CntDwnOptionen
 
     Private Sub nud_CntDwnBreit_ValueChanged( sender As Object,  e As EventArgs) Handles nud_CntDwnBreit.ValueChanged
 
-        'wirkt noch nicht, obwohl code scheinbar richtig
         CountDown.Width = CntDwn_Breite + 2
         CountDown.Height = CntDwn_Hoehe + 2
 
@@ -898,10 +899,10 @@ Public Class CntDwnOptionen
             End Select
         End If
         CountDown.CntDwn_Anzeigen()
+        CountDown.CntDwn_Anzeigen()
     End Sub
 
     Private Sub nud_CntDwnHoch_ValueChanged(sender As Object, e As EventArgs) Handles nud_CntDwnHoch.ValueChanged
-        'wirkt noch nicht, obwohl code scheinbar richtig
         CountDown.Width = CntDwn_Breite + 2
         CountDown.Height = CntDwn_Hoehe + 2
 
@@ -923,6 +924,7 @@ Public Class CntDwnOptionen
                 Case Else
             End Select
         End If
+        CountDown.CntDwn_Anzeigen()
         CountDown.CntDwn_Anzeigen()
     End Sub
 

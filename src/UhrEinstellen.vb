@@ -594,6 +594,8 @@ L0:   ' Error handling
                   UhrPreset(j) = PresetTmp(j)
                Next
          End Select
+         If UhrPresetAkt = ItemIx Then UhrPresetAkt = -1
+         If UhrPresetAkt > ItemIx Then UhrPresetAkt = UhrPresetAkt - 1
          cmb_UhrPresets.Items.RemoveAt(ItemIx)
       Else
       End If

@@ -117,15 +117,21 @@ Public Class CountDownTests
                   Dialog.nud_CntDwnHoch.Value = 40
                   Assert.Equal(322, Anzeige.Width)
                   Assert.Equal(42, Anzeige.Height)
+                  Assert.Equal(Anzeige.Size, Anzeige.pb_cntdwn.Image.Size)
+                  UhrAufSchirm2 = True
+                  CntDwnAufSchirm2 = False
                   Dialog.cmb_CntDwnPresets.Text = "Breiter Balken"
                   Dialog.btn_Merken.PerformClick()
                   Dialog.btn_uhr.PerformClick()
                   Dialog.nud_CntDwnGroesse.Value = 60
                   Assert.True(CntDwn_Typ)
                   Assert.Equal(122, Anzeige.Width)
+                  Assert.Equal(Anzeige.Size, Anzeige.pb_cntdwn.Image.Size)
+                  CntDwnAufSchirm2 = True
                   Dialog.cmb_CntDwnPresets.SelectedIndex = -1
                   Dialog.cmb_CntDwnPresets.SelectedIndex = 0
                   Assert.False(CntDwn_Typ)
+                  Assert.False(CntDwnAufSchirm2)
                   Assert.Equal(320, CntDwn_Breite)
                   Assert.Equal(322, Anzeige.Width)
                   Dialog.cmb_CntDwnPresets.Text = "Breiter Balken"
@@ -133,6 +139,29 @@ Public Class CountDownTests
                   Assert.Equal(0, CntDwnPresetAnzahl)
                   Dialog.btn_ok.PerformClick()
                   Editor.btn_cntdwnshow.PerformClick()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Entfernen_des_letzten_Presets_laesst_die_Einstellungen_wieder_oeffnen()
+        AufUi(Sub()
+                  Dim Editor = Starten()
+                  Global.miraTra.My.MyProject.Forms.CntDwnOptionen = Nothing
+                  Editor.btn_cntdwnopt.PerformClick()
+                  Dim Dialog As CntDwnOptionen = Global.miraTra.My.MyProject.Forms.CntDwnOptionen
+                  For Each Name In {"Kreis", "Balken"}
+                      NameTippen(Dialog.cmb_CntDwnPresets, Name)
+                      Dialog.btn_Merken.PerformClick()
+                  Next
+                  NameTippen(Dialog.cmb_CntDwnPresets, "Balken")
+                  Dialog.btn_Entfernen.PerformClick()
+                  Dialog.btn_ok.PerformClick()
+                  Global.miraTra.My.MyProject.Forms.CntDwnOptionen = Nothing
+                  Editor.btn_cntdwnopt.PerformClick()
+                  Dialog = Global.miraTra.My.MyProject.Forms.CntDwnOptionen
+                  Assert.Equal(-1, Dialog.cmb_CntDwnPresets.SelectedIndex)
+                  Assert.Equal(1, Dialog.cmb_CntDwnPresets.Items.Count)
+                  Dialog.btn_ok.PerformClick()
               End Sub)
     End Sub
 

@@ -88,6 +88,14 @@ Public Module Oberflaeche
         Menue.Show(Quelle, New Point(2, 2))
     End Sub
 
+    ' Tippt Name in das Eingabefeld eines Kombinationsfelds (bei Mono ein eigenes TextBox): ein Tastendruck dort
+    ' hebt die Auswahl ohne SelectedIndexChanged auf, anders als Text zu setzen, das den passenden Eintrag wählt
+    Public Sub NameTippen(ByVal Feld As ComboBox, ByVal Name As String)
+        Dim Eingabe As TextBox = CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Feld), TextBox)
+        Tippen(Eingabe, Keys.None, Name(0))
+        Eingabe.Text = Name
+    End Sub
+
     ' Ein Tastendruck auf einem Steuerelement, wie ihn Windows Forms meldet (KeyDown-Ereignis)
     Public Function Taste(ByVal Ziel As Control, ByVal Tasten As Keys) As KeyEventArgs
         Taste = New KeyEventArgs(Tasten)

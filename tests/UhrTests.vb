@@ -84,6 +84,27 @@ Public Class UhrTests
     End Sub
 
     <Fact>
+    Public Sub Entfernen_vor_dem_gewaehlten_Preset_laesst_die_Einstellungen_wieder_oeffnen()
+        AufUi(Sub()
+                  Dim DieUhr = UhrZeigen()
+                  Dim Dialog = Einstellen()
+                  For Each Name In {"Klein", "Groß"}
+                      NameTippen(Dialog.cmb_UhrPresets, Name)
+                      Dialog.btn_Merken.PerformClick()
+                  Next
+                  Dialog.cmb_UhrPresets.SelectedIndex = 1
+                  NameTippen(Dialog.cmb_UhrPresets, "Klein")
+                  Dialog.btn_Entfernen.PerformClick()
+                  Dialog.btn_ok.PerformClick()
+                  Dialog = Einstellen()
+                  Assert.Equal(0, Dialog.cmb_UhrPresets.SelectedIndex)
+                  Assert.Equal("Groß", Dialog.cmb_UhrPresets.Text)
+                  Dialog.btn_ok.PerformClick()
+                  DieUhr.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Positionsknopf_setzt_die_Uhr_wie_sein_Tag_sagt()
         AufUi(Sub()
                   Dim DieUhr = UhrZeigen()
