@@ -12,6 +12,9 @@ if [ -z "${DISPLAY:-}" ]; then
   trap 'kill $xvfb' EXIT
   export DISPLAY=:97
   sleep 1
+  # Ein Infobereich, damit das Symbol im Infobereich wirklich erscheint (Beenden über sein Menü)
+  trayer >/dev/null 2>&1 &
+  sleep 1
 fi
 export MONO_IOMAP=all
 export HOME=$(mktemp -d)

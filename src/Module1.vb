@@ -555,6 +555,7 @@ SchirmFehler:
         PosDatei = loc_miraTra_iniPreSetPath & "\miraTra.rtf"
         EditorFenster.RichEditText.SaveFile(PosDatei, RichTextBoxStreamType.RichText)
 
+        EditorFenster.NotifyIcon1.Visible = False ' Mono beendet sonst den Prozess nicht, solange das Symbol im Infobereich steht
         EditorFenster.Close()
         Application.Exit()
         End

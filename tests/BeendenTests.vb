@@ -8,7 +8,9 @@ Public Class BeendenTests
         Dim Ordner As String = NeuerDatenordner()
         Dim Hilfe As New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "miraTra.Beenden.exe") & """ """ & Ordner & """") With {.UseShellExecute = False}
         Using Prozess As Process = Process.Start(Hilfe)
-            Assert.True(Prozess.WaitForExit(60000))
+            Dim Beendet As Boolean = Prozess.WaitForExit(20000)
+            If Not Beendet Then Prozess.Kill()
+            Assert.True(Beendet)
         End Using
         Assert.True(File.Exists(Path.Combine(Ordner, "miraTra.ini")))
         Assert.True(File.Exists(Path.Combine(Ordner, "miraTra.rtf")))

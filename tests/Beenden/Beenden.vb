@@ -1,5 +1,6 @@
 ' Testhilfe für J16: startet den Editor im Datenordner args(0), ändert Einstellungen wie ein Benutzer
-' und beendet das Programm mit miraTraBeenden, das die Dateien schreibt und den Prozess mit End schließt.
+' und beendet das Programm über „Beenden“ im Menü des Infobereichs (miraTraBeenden schreibt die Dateien
+' und schließt den Prozess mit End).
 Module Beenden
     <STAThread>
     Sub Main(ByVal args() As String)
@@ -38,6 +39,8 @@ Module Beenden
         CntDwn_Preset(0).Breite = 400
         CntDwn_Preset(0).Hoehe = 30
 
-        miraTraBeenden()
+        Editor.btn_Notify.PerformClick()
+        Application.DoEvents()
+        Editor.BeendenToolStripMenuItem.PerformClick()
     End Sub
 End Module
