@@ -46,12 +46,17 @@ Partial Public Class EditorFenster
         If (aktschrift.Strikeout = True) Then btn_durchgestrichen.BackColor = Color.FromArgb(255, 204, 96)
 
         ' At most one alignment button is highlighted, in the same colour as the style buttons.
+        On Error GoTo OhneAusrichtung ' Mono wirft bei SelectionAlignment in umbrochenen Folgezeilen
         btn_links.BackColor = Color.Transparent
         If (RichEditText.SelectionAlignment = HorizontalAlignment.Left) Then btn_links.BackColor = Color.FromArgb(255, 204, 96)
         btn_zentriert.BackColor = Color.Transparent
         If (RichEditText.SelectionAlignment = HorizontalAlignment.Center) Then btn_zentriert.BackColor = Color.FromArgb(255, 204, 96)
         btn_rechts.BackColor = Color.Transparent
         If (RichEditText.SelectionAlignment = HorizontalAlignment.Right) Then btn_rechts.BackColor = Color.FromArgb(255, 204, 96)
+        Exit Sub
+OhneAusrichtung:
+        btn_zentriert.BackColor = Color.Transparent
+        btn_rechts.BackColor = Color.Transparent
     End Sub
     Private Sub ToolTipsInitialisieren()
         ' Besides the tooltips, this also sets iW1WarNochNieAn.
@@ -384,11 +389,13 @@ L0:
         Dim VonDort As Int32 = RichEditText.SelectionStart
         Dim BisDort As Int32 = VonDort + SelLng - 1
         Dim SGr As Int32
+        Dim Schritt As Int32 = 1
+        If AktSchrift IsNot Nothing And SelLng > 0 Then Schritt = SelLng ' eine Größe: auf einmal setzen, Monos Einzelschritte hinterlassen leere Abschnitte
         ' Each character gets its own size, so mixed sizes keep their spacing. With step 2, sizes
         ' 11 and 20 shrink to 9 and 18, and 3 stops at the floor of 2. With an empty selection
         ' BisDort is VonDort - 1, so the loop does not run and nothing changes.
-        For j As Int32 = VonDort To BisDort
-            RichEditText.Select(j, 1)
+        For j As Int32 = VonDort To BisDort Step Schritt
+            RichEditText.Select(j, Schritt)
             AktSchrift = RichEditText.SelectionFont
             ' CInt rounds fractional sizes before stepping, so 10.5 becomes 10 and 11.5 becomes
             ' 12.
@@ -473,6 +480,10 @@ L0:
             PaddingBox.BorderStyle = BorderStyle.None
             btn_rand.BackColor = Color.Transparent
         End If
+        For Each Textfeld As Control In {RichEditText, eZettelFenster.RichInfo} ' Mono legt den neu erzeugten Rahmenkasten über das Textfeld
+            Textfeld.SendToBack() ' und ordnet die Fenster nur bei einem neuen Platz in der Liste neu
+            Textfeld.BringToFront()
+        Next
     End Sub
     Private Sub RichEditText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichEditText.Click
         If (Me.Cursor = Cursors.Help) Then

@@ -84,8 +84,23 @@ Partial Public Class EditorFenster
                 If iW1An = True Then
                     eZettelFenster.Top += 1
                 End If
+            Case Else
+                Exit Sub
         End Select
+        e.SuppressKeyPress = True ' sonst führt Mono die Taste noch selbst aus (Strg+Umschalt+Z: Rückgängig leert den Text)
     End Sub
+
+    ' Mono reicht Alt(+Umschalt)+Pfeil nicht an RichEditText_KeyDown weiter, nur an ProcessCmdKey
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Select Case keyData
+            Case 262181 To 262184, 327717 To 327720
+                If msg.HWnd = RichEditText.Handle Then
+                    RichEditText_KeyDown(RichEditText, New KeyEventArgs(keyData))
+                    Return True
+                End If
+        End Select
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
     'Ausarbeitung der ButtonsUPn Command, zum Anpassen der Fensterposition und der Farbdialoge
     Private Sub RichEditText_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RichEditText.MouseDown

@@ -247,6 +247,7 @@ Module Module1
             AltMitte.X = eZettelFenster.Left + eZettelFenster.Width / 2
             AltMitte.Y = eZettelFenster.Top + eZettelFenster.Height / 2
         End If
+        ScrollRefZoom = Diagonale(EditorFenster.RichEditText) ' Bezug für Zoomregler und Eckenziehen, auch ehe der Regler gedrückt wurde
         ZielDiagonale = Diagonale(EditorFenster.RichEditText) * Zoom_eZettel
         ZielSeitenVh = EditorFenster.RichEditText.Width / EditorFenster.RichEditText.Height
         Posi_MPDiagSV(eZettelFenster, ZielDiagonale, AltMitte, ZielSeitenVh)

@@ -55,6 +55,22 @@ Public Class EditorTests
                   Assert.Equal(66.0F, Editor.RichEditText.SelectionFont.Size)
                   Editor.RichEditText.Select(3, 1)
                   Assert.Equal(2.0F, Editor.RichEditText.SelectionFont.Size)
+                  ' Das letzte Wort eines umbrochenen Absatzes zweimal gewählt und vergrößert: jeder Buchstabe genau zwei Schritte
+                  Editor.RichEditText.Text = String.Concat(Enumerable.Repeat("Ein langer Satz ", 8)) & "Wort"
+                  ini_SchrittSchrift = 2
+                  Dim Anfang As Integer = Editor.RichEditText.TextLength - 4
+                  Assert.True(Editor.RichEditText.GetLineFromCharIndex(Anfang) > 0)
+                  Editor.RichEditText.Select(Anfang, 4)
+                  Dim Vorher As Single = Editor.RichEditText.SelectionFont.Size
+                  For Mal = 1 To 2
+                      Editor.RichEditText.Select(Anfang, 4)
+                      Assert.True(Editor.btn_SchriftGroesser.Enabled)
+                      Editor.btn_SchriftGroesser.PerformClick()
+                  Next
+                  For j = Anfang To Anfang + 3
+                      Editor.RichEditText.Select(j, 1)
+                      Assert.Equal(Vorher + 4, Editor.RichEditText.SelectionFont.Size)
+                  Next
               End Sub)
     End Sub
 
@@ -84,7 +100,8 @@ Public Class EditorTests
                   Editor.RichEditText.Focus()
                   ini_SchrittSchrift = 2
                   For Each Tasten In {Keys.Control Or Keys.Shift Or Keys.F, Keys.Control Or Keys.Shift Or Keys.Z, Keys.Control Or Keys.Shift Or Keys.OemBackslash}
-                      Taste(Editor.RichEditText, Tasten)
+                      ' Unterdrückt, sonst führt Mono die Taste noch selbst aus (Strg+Umschalt+Z: Rückgängig leert den Text)
+                      Assert.True(Taste(Editor.RichEditText, Tasten).SuppressKeyPress)
                   Next
                   Editor.RichEditText.Select(3, 1)
                   Assert.True(Editor.RichEditText.SelectionFont.Bold)

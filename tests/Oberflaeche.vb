@@ -102,6 +102,12 @@ Public Module Oberflaeche
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {Taste})
     End Function
 
+    ' Ein Tastendruck mit Alt durch die Tastenverarbeitung des Formulars (WM_SYSKEYDOWN), wie Mono ihn zustellt
+    Public Sub AltTaste(ByVal Ziel As Control, ByVal Tasten As Keys)
+        Dim Nachricht As Message = Message.Create(Ziel.Handle, &H104, New IntPtr(CInt(Tasten)), IntPtr.Zero)
+        Ziel.PreProcessMessage(Nachricht)
+    End Sub
+
     ' Ein getipptes Zeichen: erst KeyDown, dann KeyPress, wie Windows Forms sie meldet
     Public Function Tippen(ByVal Ziel As Control, ByVal Tasten As Keys, ByVal Zeichen As Char) As KeyPressEventArgs
         Taste(Ziel, Tasten)

@@ -65,15 +65,59 @@ Public Class ZettelTests
                   Dim Editor = ZettelZeigen("Text")
                   Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
                   Dim Ort As Point = Zettel.Location
-                  Taste(Editor.RichEditText, Keys.Alt Or Keys.Right)
-                  Taste(Editor.RichEditText, Keys.Alt Or Keys.Down)
+                  AltTaste(Editor.RichEditText, Keys.Alt Or Keys.Right)
+                  AltTaste(Editor.RichEditText, Keys.Alt Or Keys.Down)
                   Assert.Equal(New Point(Ort.X + 5, Ort.Y + 5), Zettel.Location)
-                  Taste(Editor.RichEditText, Keys.Alt Or Keys.Shift Or Keys.Left)
-                  Taste(Editor.RichEditText, Keys.Alt Or Keys.Shift Or Keys.Up)
+                  AltTaste(Editor.RichEditText, Keys.Alt Or Keys.Shift Or Keys.Left)
+                  AltTaste(Editor.RichEditText, Keys.Alt Or Keys.Shift Or Keys.Up)
                   Assert.Equal(New Point(Ort.X + 4, Ort.Y + 4), Zettel.Location)
                   Editor.btn_zeigen.PerformClick()
-                  Taste(Editor.RichEditText, Keys.Alt Or Keys.Right)
+                  AltTaste(Editor.RichEditText, Keys.Alt Or Keys.Right)
                   Assert.Equal(New Point(Ort.X + 4, Ort.Y + 4), Zettel.Location)
+              End Sub)
+    End Sub
+
+    ' Zahl dunkler Bildpunkte (Schrift), die auf dem Bildschirm an der Stelle des Steuerelements zu sehen sind
+    Private Shared Function DunklePunkte(ByVal Ziel As Control) As Integer
+        Using Bild As New Bitmap(Ziel.Width, Ziel.Height)
+            Using Grafik As Graphics = Graphics.FromImage(Bild)
+                Grafik.CopyFromScreen(Ziel.PointToScreen(Point.Empty), Point.Empty, Ziel.Size)
+            End Using
+            For x = 0 To Bild.Width - 1
+                For y = 0 To Bild.Height - 1
+                    If Bild.GetPixel(x, y).GetBrightness() < 0.3 Then DunklePunkte += 1
+                Next
+            Next
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Rand_an_und_aus_laesst_den_Text_in_Editor_und_Zettel_sichtbar()
+        AufUi(Sub()
+                  Dim Editor = ZettelZeigen("Text mit Rand")
+                  Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
+                  For Mal = 1 To 2
+                      Editor.btn_rand.PerformClick()
+                      Warten(300)
+                      Assert.True(DunklePunkte(Editor.RichEditText) > 0)
+                      Assert.True(DunklePunkte(Zettel.RichInfo) > 0)
+                  Next
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ecke_ziehen_gleich_nach_dem_Zeigen_gibt_die_gezogene_Groesse()
+        AufUi(Sub()
+                  ScrollRefZoom = 0 ' wie nach dem Start: der Zoomregler wurde noch nie gedrückt
+                  Dim Editor = ZettelZeigen("Text")
+                  Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
+                  Dim Bewegen = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                  Cursor.Position = New Point(Zettel.Right - 5, Zettel.Bottom - 5)
+                  Bewegen.Invoke(Zettel, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)})
+                  Cursor.Position = New Point(Zettel.Right + 60, Zettel.Bottom + 40)
+                  Dim Breite As Integer = Cursor.Position.X - Zettel.Left
+                  Bewegen.Invoke(Zettel, {New MouseEventArgs(MouseButtons.Left, 0, 0, 0, 0)})
+                  Assert.InRange(Zettel.Width, Breite - 2, Breite + 2)
               End Sub)
     End Sub
 
