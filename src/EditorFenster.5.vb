@@ -397,7 +397,7 @@ Partial Public Class EditorFenster
         Dim Liste As System.Array
         Dim AWSPPT As String
         AWSPPT = ""
-        Liste = Process.GetProcessesByName("POWERPNT") ' nicht alle Prozesse: Mono wirft bei ProcessName eines inzwischen beendeten
+        Liste = Process.GetProcessesByName("POWERPNT") ' nur diese: Mono wirft bei ProcessName eines inzwischen beendeten Prozesses
         iMaxDxx = Liste.Length - 1
         For iDxx = 0 To iMaxDxx
             AWSatz = (CType(Liste.GetValue(iDxx), Process)).ProcessName
