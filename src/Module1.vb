@@ -63,6 +63,7 @@ Module Module1
     Public loc_miraTra_neuexe As String = loc_miraTra_iniPreSetPath & "\miraTra_neu.exe"             ' wird das sein neues miraTra.exe im lokalen Verzeichnis
     Public www_miraTra_neuchm As String = "http://updates.example/miraTra/miraTra.chm"                  ' Die Hilfedatei im Internet
     Public loc_miraTra_neuchm As String = loc_miraTra_iniPreSetPath & "\miraTra_neu.chm"             ' wird das sein neues miraTra.chm im lokalen Verzeichnis
+    Public www_Setup_Ordner As String = "https://www.vendor.example/miraTra/"                           ' Ordner der Setup-Dateien im Internet (verschlüsselt, das Setup wird ausgeführt)
 
 
     ' Schreibt in die *.ini-Datei strKey und dessen Wert in strSection
@@ -348,7 +349,7 @@ Module Module1
         For ZeichenListe = 1 To Laenge
             Zeichen = Mid(Text, ZeichenListe, 1)
             If Zeichen = ":" Then
-                If ZeichenListe > 3 And Not ZeichenListe >= Laenge - 1 Then
+                If ZeichenListe >= 3 And Not ZeichenListe >= Laenge - 1 Then
                     StdStr = Mid(Text, ZeichenListe - 2, 2)
                     Stunde = CInt(StdStr)
                     MinStr = Mid(Text, ZeichenListe + 1, 2)

@@ -85,6 +85,7 @@ Public Class Uhr
 
         'Zifferblatt
         If ZBAn Then
+            ZBFarbe.Dispose()
             ZBFarbe = New SolidBrush(Farbe_ZB)
             Peter.FillEllipse(ZBFarbe, CSng(UhrMPx - UhrRadius), CSng(UhrMPy - UhrRadius), CSng(2 * UhrRadius), CSng(2 * UhrRadius))
         End If
@@ -100,6 +101,7 @@ Public Class Uhr
             ZBRW = 2 * (UhrRadius + ZBRandBreite * 0.5)
 
             Peter.DrawEllipse(ZBRand, ZBRx, ZBRy, ZBRW, ZBRW)
+            ZBRand.Dispose()
         End If
 
         If MinPkteAn Then
@@ -186,7 +188,15 @@ Public Class Uhr
             Peter.DrawLine(ZeigerH, UhrMPx, UhrMPy, UhrMPx + sLang, UhrMPy)
             ZeigerH.Dispose()
         End If
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Bild
+        Peter.Dispose()
+        Font1.Dispose()
+        ZeigerS.Dispose()
+        ZeigerH.Dispose()
+        Strich.Dispose()
+        StrichMin.Dispose()
+        dicker.Dispose()
 
     End Sub
 

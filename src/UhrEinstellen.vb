@@ -291,16 +291,16 @@ L0:   ' Error handling
          Select Case LetzterPosBtn
             Case 0 ' Obere Zeile
                Uhr.Left = UhrSchirmLinks
-               Uhr.Top = 0
+               Uhr.Top = UhrSchirmOben
             Case 2
-               Uhr.Left = UhrSchirmBreite - Uhr.Width
-               Uhr.Top = 0
+               Uhr.Left = UhrSchirmLinks + UhrSchirmBreite - Uhr.Width
+               Uhr.Top = UhrSchirmOben
             Case 6
                Uhr.Left = UhrSchirmLinks
-               Uhr.Top = UhrSchirmHoehe - Uhr.Height
+               Uhr.Top = UhrSchirmOben + UhrSchirmHoehe - Uhr.Height
             Case 8
                Uhr.Left = UhrSchirmLinks + UhrSchirmBreite - Uhr.Width
-               Uhr.Top = UhrSchirmHoehe - Uhr.Height
+               Uhr.Top = UhrSchirmOben + UhrSchirmHoehe - Uhr.Height
          End Select
 
          UhrRadius = nud_UhrGroesse.Value

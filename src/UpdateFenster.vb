@@ -3,6 +3,7 @@ Public Class UpdateFenster
     Private Const CS_DROPSHADOW As Integer = &H20000
     Public AktuelleVersion As String
     Public UpdateVersion As String
+    Private SetupDateiAufServer As String ' SetupDateiName wird nach dem Herunterladen zum lokalen Pfad
     Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
@@ -19,6 +20,7 @@ Public Class UpdateFenster
         If System.IO.File.Exists(loc_UpDate_info) Then
             NewRelease = INI_Lesen("miraTraUpDate", "Release", "0", loc_UpDate_info)
             SetupDateiName = INI_Lesen("miraTraUpDate", "SetupDateiNameAktuell", "0", loc_UpDate_info)
+            SetupDateiAufServer = SetupDateiName
             UpdateVersion = INI_Lesen("Release" & NewRelease, "RVersion", "0", loc_UpDate_info)
             AktuelleVersion = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor
 
@@ -95,7 +97,7 @@ Public Class UpdateFenster
         If sfd_SetupSpeichern.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Zielpfad = sfd_SetupSpeichern.FileName()
             If Zielpfad IsNot Nothing Then
-                If HerunterLaden("http://www.vendor.example/miraTra/" & SetupDateiName, Zielpfad) = False Then
+                If HerunterLaden(www_Setup_Ordner & SetupDateiAufServer, Zielpfad) = False Then
                     Meldung = "Es gab einen Fehler beim Speichern der neuen Setup-Datei. "
                     Meldung = Meldung & HerunterLadenFehler
                     sw_MsgBox(Meldung, "iPelveza·I - Info", vbOKOnly, 1)

@@ -87,6 +87,8 @@ Partial Public Class eZettelFenster
             AusZeit = ZeitangabeSuchen(Me.RichInfo.Text)
             ' A result of "0" stands for no time found in the text.
             If AusZeit <> "0" Then
+                StundeAusZeit = CInt(Mid(AusZeit, 1, 2))
+                MinuteAusZeit = CInt(Mid(AusZeit, 4, 2))
                 ' Times compare as minutes since midnight, e.g. 14:05 is 845.
                 AutoAusZeitStart = DateAndTime.Now.Hour * 60 + DateAndTime.Now.Minute
                 AutoAusZeitAktuell = StundeAusZeit * 60 + MinuteAusZeit
@@ -135,7 +137,7 @@ Partial Public Class eZettelFenster
     ''' </summary>
     Private Sub tmr_miraTraAutoAus_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmr_miraTraAutoAus.Tick
         'Automatische Lautsprecher- , Text- und Bildausschaltung'
-        If iW1AutoAus = True Then
+        If iW1AutoAus = True And AusZeit <> "0" Then
             Dim StundeAusZeit As Integer = Int(CInt(Mid(AusZeit, 1, 2)))
             Dim MinuteAusZeit As Integer = Int(CInt(Mid(AusZeit, 4, 2)) + iW1AutoAusZeit)
             If MinuteAusZeit >= 60 Then
@@ -207,12 +209,12 @@ Partial Public Class eZettelFenster
 
     ''' <summary>
     ''' Without the left button this only hit-tests the four 20-pixel corner zones; with it, and a
-    ''' zone already found, it resizes.
+    ''' resize started by a press in a zone, it resizes.
     ''' </summary>
     Private Sub eZettelFenster_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, InfoPaddingBox.MouseMove
         Dim ZugeNah, TastenDruckErgebnis As Boolean
         ZugeNah = False
-        If PadGrAEndPot = True And e.Button = System.Windows.Forms.MouseButtons.Left Then
+        If PadGrAEndAkt = True And e.Button = System.Windows.Forms.MouseButtons.Left Then
             ZugeNah = True
         End If
 

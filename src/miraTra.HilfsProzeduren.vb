@@ -57,7 +57,7 @@ Partial Public Class EditorFenster
         If EditModus Then
             Dim Markiert As Boolean = False
 
-            If e.Button = Windows.Forms.MouseButtons.Left Then
+            If e.Button = Windows.Forms.MouseButtons.Left And PadGrAEndAkt Then
                 Markiert = True
             End If
 
@@ -447,10 +447,10 @@ fehler:
                 colPos = InStr(zeit, ":")     '-> Wert im Textfeld ist min:sek,
 
                 If colPos > 0 Then
-                    min = Mid(zeit, 1, colPos - 1)
-                    sek = Mid(zeit, colPos + 1, Len(zeit) - colPos)
+                    min = Val(Mid(zeit, 1, colPos - 1))
+                    sek = Val(Mid(zeit, colPos + 1, Len(zeit) - colPos))
                 Else
-                    zeit = Format(CInt(zeit), "0000")
+                    zeit = Format(Val(zeit), "0000")
                     min = Strings.Left(zeit, 2)
                     sek = Strings.Right(zeit, 2)
 
@@ -629,10 +629,10 @@ fehler:
         colPos = InStr(zeit, ":")     '-> Wert im Textfeld ist min:sek,
 
         If colPos > 0 Then
-            min = Mid(zeit, 1, colPos - 1)
-            sek = Mid(zeit, colPos + 1, Len(zeit) - colPos)
+            min = Val(Mid(zeit, 1, colPos - 1))
+            sek = Val(Mid(zeit, colPos + 1, Len(zeit) - colPos))
         Else
-            zeit = Format(CInt(zeit), "0000")
+            zeit = Format(Val(zeit), "0000")
             min = Strings.Left(zeit, 2)
             sek = Strings.Right(zeit, 2)
         End If

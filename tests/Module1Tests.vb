@@ -3,6 +3,7 @@ Public Class Module1Tests
     <Fact>
     Public Sub ZeitangabeSuchen_findet_gueltige_Uhrzeit_im_Text()
         Assert.Equal("14:30", ZeitangabeSuchen("Ende heute um 14:30 Uhr"))
+        Assert.Equal("09:15", ZeitangabeSuchen("09:15 Ende"))
         Assert.Equal("0", ZeitangabeSuchen("Heute ohne Uhrzeit"))
         Assert.Equal("0", ZeitangabeSuchen("Ende um 25:70 Uhr"))
     End Sub

@@ -40,6 +40,9 @@ Public Class UhrTests
                       Assert.Equal(Color.Blue.ToArgb(), Punkt(Bild, StundenWinkel, hLang * 0.6).ToArgb())
                   End If
                   Assert.Equal(0, Punkt(Bild, MinutenWinkel + 180, mLang * 0.7).A)
+                  ' Jeder Takt ersetzt das Bild und gibt das alte frei
+                  Warten(1100)
+                  Assert.Throws(Of ArgumentException)(Function() Bild.Width)
                   DieUhr.Close()
               End Sub)
     End Sub
@@ -117,6 +120,13 @@ Public Class UhrTests
                   Assert.Equal(UhrSchirmLinks + UhrSchirmBreite - DieUhr.Width - 1, DieUhr.Left)
                   Knoepfe.First(Function(k) CInt(k.Tag) = 0).PerformClick()
                   Assert.Equal(New Point(UhrSchirmLinks, UhrSchirmOben), DieUhr.Location)
+                  ' Größe ändern in einer Ecke des zweiten Bildschirms (rechts neben dem ersten): die Uhr bleibt dort
+                  Knoepfe.First(Function(k) CInt(k.Tag) = 2).PerformClick()
+                  UhrSchirmLinks = UhrSchirmBreite
+                  UhrSchirmOben = 100
+                  Dialog.nud_UhrGroesse.Value = Dialog.nud_UhrGroesse.Value + 1
+                  Assert.Equal(New Point(UhrSchirmLinks + UhrSchirmBreite - DieUhr.Width, 100), DieUhr.Location)
+                  Knoepfe.First(Function(k) CInt(k.Tag) = 0).PerformClick()
                   Dialog.btn_ok.PerformClick()
                   DieUhr.Close()
               End Sub)

@@ -99,6 +99,59 @@ Public Class UpdateTests
         Assert.False(UpDatesPruefen)
     End Sub
 
+    ' Gibt im Dateidialog (bei Mono ein eigenes Formular), sobald er eine Weile offen ist, Datei ein und klickt Speichern
+    Private Shared Function BeiDateiDialog(ByVal Dialog As FileDialog, ByVal Datei As String) As System.Windows.Forms.Timer
+        Dim Art As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 100}
+        Dim Ticks As Integer
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Formular As Form = CType(GetType(CommonDialog).GetField("form", Art).GetValue(Dialog), Form)
+                                 If Formular Is Nothing OrElse Not Formular.Visible Then Return
+                                 Ticks += 1
+                                 If Ticks < 3 Then Return
+                                 Uhr.Stop()
+                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Art).GetValue(Dialog), ComboBox).Text = Datei
+                                 CType(GetType(FileDialog).GetField("openSaveButton", Art).GetValue(Dialog), Button).PerformClick()
+                             End Sub
+        Uhr.Start()
+        Return Uhr
+    End Function
+
+    <Fact>
+    Public Sub Setup_herunterladen_gelingt_auch_nach_einem_Fehlschlag()
+        Dim Ziele As New List(Of String)
+        Dim Meldungen As New List(Of String)
+        Dim Server As HttpListener = ServerStarten(StubOrdner())
+        Try
+            AufUi(Sub()
+                      NeuerDatenordner()
+                      EditorStarten()
+                      HerunterLaden(www_UpDate_info, loc_UpDate_info)
+                      Dim Fenster As UpdateFenster = Global.miraTra.My.MyProject.Forms.UpdateFenster
+                      Fenster.Show()
+                      ' Erst ein Ordner, den der Server nicht hat, dann der richtige
+                      For Each Ordner In {"fehlt/", "miraTra/"}
+                          www_Setup_Ordner = www_UpDate_info.Replace("miraTra/miraTraUpdate.info", Ordner)
+                          Ziele.Add(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".exe"))
+                          Dim Datei = BeiDateiDialog(Fenster.sfd_SetupSpeichern, Ziele.Last())
+                          Dim Meldung = BeiDialog(Of sw_MsgBoxForm)(Sub(f)
+                                                                        Meldungen.Add(f.lbl_InfoText.Text)
+                                                                        If f.btn_3.Visible Then f.btn_3.PerformClick() Else f.btn_2.PerformClick()
+                                                                    End Sub)
+                          Fenster.btn_SetupDownload.PerformClick()
+                          Datei.Stop()
+                          Meldung.Stop()
+                      Next
+                      Fenster.Close()
+                  End Sub)
+        Finally
+            Server.Close()
+        End Try
+        Assert.Contains("Fehler beim Speichern", Meldungen(0))
+        Assert.Contains("am folgenden Ort gespeichert", Meldungen(1))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(StubOrdner(), "miraTra", "miraTra_Setup_8.exe")), File.ReadAllBytes(Ziele(1)))
+    End Sub
+
     <Fact>
     Public Sub Updates_suchen_mit_Release_7_meldet_aktuelle_Version()
         Dim Ordner As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))

@@ -111,12 +111,28 @@ Public Class ZettelTests
                   ScrollRefZoom = 0 ' wie nach dem Start: der Zoomregler wurde noch nie gedrückt
                   Dim Editor = ZettelZeigen("Text")
                   Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
-                  Dim Bewegen = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                  Cursor.Position = New Point(Zettel.Right - 5, Zettel.Bottom - 5)
+                  Dim Art As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                  Dim Bewegen = GetType(Control).GetMethod("OnMouseMove", Art)
+                  Dim Druecken = GetType(Control).GetMethod("OnMouseDown", Art)
+                  Dim Links As New MouseEventArgs(MouseButtons.Left, 0, 0, 0, 0)
+                  Dim Ecke As New Point(Zettel.Right - 5, Zettel.Bottom - 5)
+                  Dim Groesse As Size = Zettel.Size
+                  ' In der Mitte des oberen Rands gedrückt und in die Ecke gezogen: der Zettel bleibt, wie er ist
+                  Cursor.Position = New Point(Zettel.Left + Zettel.Width \ 2, Zettel.Top + 2)
                   Bewegen.Invoke(Zettel, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)})
+                  Druecken.Invoke(Zettel, {Links})
+                  For Each Ort In {Ecke, New Point(Ecke.X + 60, Ecke.Y + 40)}
+                      Cursor.Position = Ort
+                      Bewegen.Invoke(Zettel, {Links})
+                  Next
+                  GetType(Control).GetMethod("OnMouseUp", Art).Invoke(Zettel, {Links})
+                  Assert.Equal(Groesse, Zettel.Size)
+                  Cursor.Position = Ecke
+                  Bewegen.Invoke(Zettel, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)})
+                  Druecken.Invoke(Zettel, {Links})
                   Cursor.Position = New Point(Zettel.Right + 60, Zettel.Bottom + 40)
                   Dim Breite As Integer = Cursor.Position.X - Zettel.Left
-                  Bewegen.Invoke(Zettel, {New MouseEventArgs(MouseButtons.Left, 0, 0, 0, 0)})
+                  Bewegen.Invoke(Zettel, {Links})
                   Assert.InRange(Zettel.Width, Breite - 2, Breite + 2)
               End Sub)
     End Sub
@@ -136,6 +152,11 @@ Public Class ZettelTests
                   Dim Zettel As eZettelFenster = Global.miraTra.My.MyProject.Forms.eZettelFenster
                   Assert.True(Zettel.tmr_miraTraAutoAus.Enabled)
                   Zettel.tmr_miraTraAutoAus.Interval = 50
+                  Warten(300)
+                  Assert.True(Zettel.Visible)
+                  ' Die Uhrzeit aus dem Text genommen: der laufende Zeitgeber blendet nicht aus (und stürzt nicht ab)
+                  Editor.RichEditText.Text = "Ende offen"
+                  Editor.btn_akt.PerformClick()
                   Warten(300)
                   Assert.True(Zettel.Visible)
                   ' vor 59 Minuten: die Stunde ist kleiner, die Minute meist größer als jetzt (nicht über Mitternacht zurück)
