@@ -330,8 +330,8 @@ Public Class CntDwnOptionen
 
     Private Sub nud_CntDwnGroesse_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nud_CntDwnGroesse.ValueChanged
 
-        CountDown.Width = (CntDwn_Radius * 2) + 2
-        CountDown.Height = (CntDwn_Radius * 2) + 2
+        CountDown.Width = (nud_CntDwnGroesse.Value * 2) + 2
+        CountDown.Height = (nud_CntDwnGroesse.Value * 2) + 2
 
         If LaedtCntDwnEinstellungen = False Then
             CntDwn_Radius = Convert.ToInt32(nud_CntDwnGroesse.Value)
@@ -340,16 +340,16 @@ Public Class CntDwnOptionen
             Select Case CntDwn_LetzterPosBtn
                 Case 0
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = 0
+                    CountDown.Top = CntDwnSchirmOben
                 Case 2
-                    CountDown.Left = CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = 0
+                    CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
+                    CountDown.Top = CntDwnSchirmOben
                 Case 6
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case 8
                     CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case Else
             End Select
         Else
@@ -358,7 +358,6 @@ Public Class CntDwnOptionen
             nud_CntDwnGroesse.Value = CntDwn_Radius
         End If
 
-        CountDown.CntDwn_Anzeigen()
         CountDown.CntDwn_Anzeigen()
     End Sub
 
@@ -538,6 +537,7 @@ Public Class CntDwnOptionen
 
                 .Name = cmb_CntDwnPresets.Text
                 .Typ = CntDwn_Typ
+                .TypUpDown = CntDwn_UpDown
                 .Links = CountDown.Left
                 .Oben = CountDown.Top
                 .Radius = CntDwn_Radius
@@ -736,14 +736,15 @@ Public Class CntDwnOptionen
                 CntDwn_AktName = .Name
                 CntDwn_Typ = .Typ
                 CntDwn_UpDown = .TypUpDown
-                ' The stored absolute position is converted back to one relative to the current
-                ' screen origin.
+                ' The stored absolute position is converted back to one relative to the origin of
+                ' the preset's screen.
+                CntDwnAufSchirm2 = .AufSchirm2
+                Call SchirmErmitteln()
                 CntDwn_PosLinks = .Links - CntDwnSchirmLinks
                 CntDwn_PosOben = .Oben - CntDwnSchirmOben
                 CntDwn_Radius = .Radius
                 CntDwn_Breite = .Breite
                 CntDwn_Hoehe = .Hoehe
-                CntDwnAufSchirm2 = .AufSchirm2
                 CntDwn_Vg = .VorderGrund
                 CntDwn_Hg = .HinterGrund
                 CntDwn_Rahmen = .Rahmen
@@ -783,8 +784,8 @@ Public Class CntDwnOptionen
                 pb_FarbeHG.BackColor = CntDwn_Hg
                 pb_FarbeRahmen.BackColor = CntDwn_Rahmen
 
-                chk_Rahmen.Checked = CntDwn_RahmenAn
                 nud_RahmenStark.Value = CntDwn_Stark
+                chk_Rahmen.Checked = CntDwn_RahmenAn
 
                 chk_TonAmEnde.Checked = CntDwn_TonAmEnde
                 If CntDwn_ZeitAnzAn = True then
@@ -876,7 +877,7 @@ Public Class CntDwnOptionen
 
     Private Sub nud_CntDwnBreit_ValueChanged( sender As Object,  e As EventArgs) Handles nud_CntDwnBreit.ValueChanged
 
-        CountDown.Width = CntDwn_Breite + 2
+        CountDown.Width = nud_CntDwnBreit.Value + 2
         CountDown.Height = CntDwn_Hoehe + 2
 
 
@@ -885,46 +886,44 @@ Public Class CntDwnOptionen
             Select Case CntDwn_LetzterPosBtn
                 Case 0
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = 0
+                    CountDown.Top = CntDwnSchirmOben
                 Case 2
-                    CountDown.Left = CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = 0
+                    CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
+                    CountDown.Top = CntDwnSchirmOben
                 Case 6
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case 8
                     CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case Else
             End Select
         End If
-        CountDown.CntDwn_Anzeigen()
         CountDown.CntDwn_Anzeigen()
     End Sub
 
     Private Sub nud_CntDwnHoch_ValueChanged(sender As Object, e As EventArgs) Handles nud_CntDwnHoch.ValueChanged
         CountDown.Width = CntDwn_Breite + 2
-        CountDown.Height = CntDwn_Hoehe + 2
+        CountDown.Height = nud_CntDwnHoch.Value + 2
 
         If LaedtCntDwnEinstellungen = False Then
             CntDwn_Hoehe = Convert.ToInt32(nud_CntDwnHoch.Value)
             Select Case CntDwn_LetzterPosBtn
                 Case 0
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = 0
+                    CountDown.Top = CntDwnSchirmOben
                 Case 2
-                    CountDown.Left = CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = 0
+                    CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
+                    CountDown.Top = CntDwnSchirmOben
                 Case 6
                     CountDown.Left = CntDwnSchirmLinks
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case 8
                     CountDown.Left = CntDwnSchirmLinks + CntDwnSchirmBreite - CountDown.Width
-                    CountDown.Top = CntDwnSchirmHoehe - CountDown.Height
+                    CountDown.Top = CntDwnSchirmOben + CntDwnSchirmHoehe - CountDown.Height
                 Case Else
             End Select
         End If
-        CountDown.CntDwn_Anzeigen()
         CountDown.CntDwn_Anzeigen()
     End Sub
 

@@ -198,7 +198,8 @@ Public Class CountDown
             Dim HgBrush As New SolidBrush(CntDwn_Hg)
             Dim VgBrush As New SolidBrush(CntDwn_Vg)
             Dim RahmenStift As New Pen(CntDwn_Rahmen)
-            Dim Bmp As New Bitmap(Me.Width, Me.Height)
+            ' Das Bild hat gleich die Größe, die das Fenster unten je nach Form bekommt
+            Dim Bmp As New Bitmap(If(CntDwn_Typ, CntDwn_Radius * 2, CntDwn_Breite) + 2, If(CntDwn_Typ, CntDwn_Radius * 2, CntDwn_Hoehe) + 2)
             Dim Grafik As Graphics = Graphics.FromImage(Bmp)
             Dim CntDwn_Win As Single
             Dim CntDwn_act As Single
@@ -228,7 +229,7 @@ Public Class CountDown
                 ' leaves the sweep and fill at 0.
                 Case "Aus"
                     CntDwn_Win = 120
-                    CntDwn_act = 0.66
+                    CntDwn_act = 0.33
             End Select
 
             If CntDwn_Typ Then ' Kreis
@@ -300,7 +301,7 @@ Public Class CountDown
                     Farbe1 = FarbeAEndern(RahmenStift.Color, -33)
                     Farbe2 = FarbeAEndern(RahmenStift.Color, 33)
                     Verlauf_Zaehler = New Drawing2D.LinearGradientBrush(RectPic, Farbe1, Farbe2, 90, True)
-                    .FillPath(Verlauf_Zaehler, CreateRoundedRectPath(Rahmen, Radius))
+                    If CntDwn_RahmenAn Then .FillPath(Verlauf_Zaehler, CreateRoundedRectPath(Rahmen, Radius))
 
                     'Hg
                     Dim Flaeche_Hg As New RectangleF
@@ -365,7 +366,12 @@ Public Class CountDown
                 Grafik.DrawString(rText, CntDwnZeit_Font, CntDwnZeit_Col, LposZeit, OPosZeit)
             End If
 
+            If pb_cntdwn.Image IsNot Nothing Then pb_cntdwn.Image.Dispose()
             pb_cntdwn.Image = Bmp
+            Grafik.Dispose()
+            HgBrush.Dispose()
+            VgBrush.Dispose()
+            RahmenStift.Dispose()
 
             ' Zeit abgelaufen
             If CntDwn_RestZeit = 0 Then

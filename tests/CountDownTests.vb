@@ -114,11 +114,14 @@ Public Class CountDownTests
         AufUi(Sub()
                   Dim Editor = Starten()
                   CntDwnPresetAnzahl = 0
+                  CntDwn_Typ = False
                   Editor.btn_cntdwnshow.PerformClick()
+                  Dim Anzeige As CountDown = Global.miraTra.My.MyProject.Forms.CountDown
+                  ' Schon das erste Bild des Balkens hat die Größe des Fensters
+                  Assert.Equal(Anzeige.Size, Anzeige.pb_cntdwn.Image.Size)
                   Global.miraTra.My.MyProject.Forms.CntDwnOptionen = Nothing
                   Editor.btn_cntdwnopt.PerformClick()
                   Dim Dialog As CntDwnOptionen = Global.miraTra.My.MyProject.Forms.CntDwnOptionen
-                  Dim Anzeige As CountDown = Global.miraTra.My.MyProject.Forms.CountDown
                   Dialog.btn_balken.PerformClick()
                   Assert.False(CntDwn_Typ)
                   Dialog.nud_CntDwnBreit.Value = 320
@@ -126,12 +129,20 @@ Public Class CountDownTests
                   Assert.Equal(322, Anzeige.Width)
                   Assert.Equal(42, Anzeige.Height)
                   Assert.Equal(Anzeige.Size, Anzeige.pb_cntdwn.Image.Size)
+                  ' Jedes neue Bild gibt das alte frei
+                  Dim Vorher As Image = Anzeige.pb_cntdwn.Image
+                  Anzeige.CntDwn_Anzeigen()
+                  Assert.Throws(Of ArgumentException)(Function() Vorher.Width)
                   UhrAufSchirm2 = True
                   CntDwnAufSchirm2 = False
+                  Dialog.nud_RahmenStark.Value = 5
+                  Dialog.chk_Rahmen.Checked = True
                   Dialog.cmb_CntDwnPresets.Text = "Breiter Balken"
                   Dialog.btn_Merken.PerformClick()
                   Dialog.btn_uhr.PerformClick()
                   Dialog.nud_CntDwnGroesse.Value = 60
+                  Dialog.nud_RahmenStark.Value = 2
+                  Dialog.chk_Rahmen.Checked = False
                   Assert.True(CntDwn_Typ)
                   Assert.Equal(122, Anzeige.Width)
                   Assert.Equal(Anzeige.Size, Anzeige.pb_cntdwn.Image.Size)
@@ -142,9 +153,42 @@ Public Class CountDownTests
                   Assert.False(CntDwnAufSchirm2)
                   Assert.Equal(320, CntDwn_Breite)
                   Assert.Equal(322, Anzeige.Width)
+                  Assert.Equal(5, CntDwn_Stark)
+                  Assert.Equal(5D, Dialog.nud_RahmenStark.Value)
                   Dialog.cmb_CntDwnPresets.Text = "Breiter Balken"
                   Dialog.btn_Entfernen.PerformClick()
                   Assert.Equal(0, CntDwnPresetAnzahl)
+                  Dialog.btn_ok.PerformClick()
+                  Editor.btn_cntdwnshow.PerformClick()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Groessen_in_einer_Ecke_des_zweiten_Bildschirms_bleiben_in_der_Ecke()
+        AufUi(Sub()
+                  Dim Editor = Starten()
+                  Editor.btn_cntdwnshow.PerformClick()
+                  Global.miraTra.My.MyProject.Forms.CntDwnOptionen = Nothing
+                  Editor.btn_cntdwnopt.PerformClick()
+                  Dim Dialog As CntDwnOptionen = Global.miraTra.My.MyProject.Forms.CntDwnOptionen
+                  Dim Anzeige As CountDown = Global.miraTra.My.MyProject.Forms.CountDown
+                  Dim Knoepfe = Dialog.bx_Position.Controls.OfType(Of Button)().ToList()
+                  ' Der zweite Bildschirm liegt rechts neben dem ersten und etwas tiefer
+                  Dim Ecke = Sub(Tag As Integer)
+                                 Knoepfe.First(Function(k) CInt(k.Tag) = Tag).PerformClick()
+                                 CntDwnSchirmLinks = CntDwnSchirmBreite
+                                 CntDwnSchirmOben = 50
+                             End Sub
+                  Ecke(2)
+                  Dialog.nud_CntDwnGroesse.Value = 60
+                  Assert.Equal(New Point(CntDwnSchirmLinks + CntDwnSchirmBreite - 122, 50), Anzeige.Location)
+                  Assert.Equal(122, Anzeige.Width)
+                  Dialog.btn_balken.PerformClick()
+                  Ecke(8)
+                  Dialog.nud_CntDwnBreit.Value = 280
+                  Assert.Equal(CntDwnSchirmLinks + CntDwnSchirmBreite, Anzeige.Right)
+                  Dialog.nud_CntDwnHoch.Value = 60
+                  Assert.Equal(New Rectangle(CntDwnSchirmLinks + CntDwnSchirmBreite - 282, 50 + CntDwnSchirmHoehe - 62, 282, 62), Anzeige.Bounds)
                   Dialog.btn_ok.PerformClick()
                   Editor.btn_cntdwnshow.PerformClick()
               End Sub)
