@@ -18,6 +18,8 @@ Partial Public Class EditorFenster
     ''' </summary>
     Public Sub KnoepfeAnpassen()
         Dim aktschrift As Font = RichEditText.SelectionFont
+        ' Bei mehreren Schriften in der Auswahl (Nothing) bleiben die Schriftknöpfe, wie SelectionChanged sie setzt
+        If aktschrift Is Nothing Then GoTo Ausrichtung
         ' die Buttons wieder einschalten
         btn_SchriftGroesser.Enabled = True
         btn_SchriftKleiner.Enabled = True
@@ -45,6 +47,7 @@ Partial Public Class EditorFenster
         ' nur wenn ein Schnitt durchgestrichen ist, Hintergrund markieren
         If (aktschrift.Strikeout = True) Then btn_durchgestrichen.BackColor = Color.FromArgb(255, 204, 96)
 
+Ausrichtung:
         ' At most one alignment button is highlighted, in the same colour as the style buttons.
         On Error GoTo OhneAusrichtung ' Mono wirft bei SelectionAlignment in umbrochenen Folgezeilen
         btn_links.BackColor = Color.Transparent
@@ -191,11 +194,11 @@ OhneAusrichtung:
 L0:
     End Sub
     ''' <summary>
-    ''' Runs on mouse moves over a preset or the bare form. It resets Cursors.Help, so help mode
-    ''' ends as soon as the pointer crosses them.
+    ''' Runs on mouse moves over a preset or the bare form. Over the bare form it resets
+    ''' Cursors.Help, so help mode ends there; over a preset it stays for that preset's help.
     ''' </summary>
     Private Sub btn_PreSet_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Me.Cursor = Cursors.Default
+        If sender Is Me Then Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
     ''' After an unlock, this puts the pointer on the centre of the lock button. It adds form and
@@ -390,7 +393,8 @@ L0:
         Dim BisDort As Int32 = VonDort + SelLng - 1
         Dim SGr As Int32
         Dim Schritt As Int32 = 1
-        If AktSchrift IsNot Nothing And SelLng > 0 Then Schritt = SelLng ' eine Größe: auf einmal setzen, Monos Einzelschritte hinterlassen leere Abschnitte
+        RichEditText.Select(VonDort, SelLng) ' Mono meldet für eine mit Maus oder Tasten gewählte Auswahl sonst die Schrift eines Abschnitts, auch bei gemischten Stilen
+        If RichEditText.SelectionFont IsNot Nothing And SelLng > 0 Then Schritt = SelLng ' eine Größe: auf einmal setzen, Monos Einzelschritte hinterlassen leere Abschnitte
         ' Each character gets its own size, so mixed sizes keep their spacing. With step 2, sizes
         ' 11 and 20 shrink to 9 and 18, and 3 stops at the floor of 2. With an empty selection
         ' BisDort is VonDort - 1, so the loop does not run and nothing changes.

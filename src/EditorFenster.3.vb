@@ -193,6 +193,7 @@ ErrorHand:
         Select Case Err.Number
             'kein Text markiert
             Case 91
+                NurAnzeigeSgAEndern = False
                 btn_SchriftGroesser.Enabled = False
                 btn_SchriftKleiner.Enabled = False
                 combo_SchriftGroesse.Enabled = False
@@ -271,14 +272,15 @@ ErrorHand:
             Select Case Button.Tag
                 Case ConstSchriftArtFett
                     ' Xor toggles only this style bit and keeps the others. For example, Bold Or
-                    ' Italic Xor Bold leaves Italic.
-                    RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Bold)
+                    ' Italic Xor Bold leaves Italic. A selection over several fonts (Nothing), which
+                    ' the shortcuts reach even with the buttons off, keeps its styles.
+                    If RichEditText.SelectionFont IsNot Nothing Then RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Bold)
                 Case ConstSchriftArtKursiv
-                    RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Italic)
+                    If RichEditText.SelectionFont IsNot Nothing Then RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Italic)
                 Case ConstSchriftArtUnterstrichen
-                    RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Underline)
+                    If RichEditText.SelectionFont IsNot Nothing Then RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Underline)
                 Case ConstSchriftArtDurchgestrichen
-                    RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Strikeout)
+                    If RichEditText.SelectionFont IsNot Nothing Then RichEditText.SelectionFont = New Font(RichEditText.SelectionFont, RichEditText.SelectionFont.Style Xor FontStyle.Strikeout)
 
                 Case "links"
                     RichEditText.SelectionAlignment = HorizontalAlignment.Left

@@ -204,7 +204,7 @@ Partial Public Class EditorFenster
                 PreSetTxT(Wert) = RichEditText.Rtf
 
                 ' A preset that is empty or only whitespace shows "{leer}" as its hint.
-                If Trim(RichEditText.Text) = "" Then
+                If RichEditText.Text.Trim() = "" Then
                     PreSetToolTips.SetToolTip(btn_PreSet(Wert), "{leer}")
                 Else
                     Txt = RichEditText.Text

@@ -134,8 +134,10 @@ Partial Public Class EditorFenster
                                                  ByVal e As System.EventArgs) _
         Handles combo_SchriftGroesse.TextChanged
 
-        Dim LKonstante As FontStyle
+        Dim LKonstante As Single
         Dim LokaleSchriftart As System.Drawing.Font
+        ' Keine Größe (Buchstaben, 0) oder mehrere Schriften in der Auswahl (Nothing): die Auswahl bleibt, wie sie ist
+        On Error Resume Next
         ' While NurAnzeigeSgAEndern is set, only the combo display changes and the selection keeps
         ' its font.
         If NurAnzeigeSgAEndern Then
@@ -143,7 +145,7 @@ Partial Public Class EditorFenster
             LokaleSchriftart = Me.RichEditText.SelectionFont
             Select Case ModusSchriftGroessenAEnderung
                 Case "Vorwahl"
-                    LKonstante = CType(Me.combo_SchriftGroesse.SelectedItem, FontStyle)
+                    LKonstante = CType(Me.combo_SchriftGroesse.SelectedItem, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
                                                            LKonstante, _
                                                            LokaleSchriftart.Style)
@@ -152,12 +154,12 @@ Partial Public Class EditorFenster
 
                 Case "Tippend"
                 Case "Getippt"
-                    LKonstante = CType(Me.combo_SchriftGroesse.Text, FontStyle)
+                    LKonstante = CType(Me.combo_SchriftGroesse.Text, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
                                                            LKonstante, _
                                                            LokaleSchriftart.Style)
                 Case "Knopf"
-                    LKonstante = CType(Me.combo_SchriftGroesse.Text, FontStyle)
+                    LKonstante = CType(Me.combo_SchriftGroesse.Text, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
                                                            LKonstante, _
                                                            LokaleSchriftart.Style)
@@ -242,13 +244,14 @@ Partial Public Class EditorFenster
         LokaleZZstring = CType(Me.combo_Schriften.Text, String)
         LokaleZZstring = Me.combo_Schriften.SelectedValue
         NameSchriftfamilienname = CType(Me.combo_Schriften.SelectedItem.ToString, String)
+        If RichEditText.SelectionFont Is Nothing Then Exit Sub ' mehrere Schriften in der Auswahl
         AktuelleSchriftfamilie = CType(RichEditText.SelectionFont.FontFamily, FontFamily)
         AktuelleSchriftart = CType(RichEditText.SelectionFont, Font)
         Style = Nothing
-        ' The Font constructor throws if the family has no bold face; then italic is tried. If
-        ' that also fails, the exception is not caught here.
+        ' The Font constructor throws if the family lacks the current style; then italic is tried.
+        ' If that also fails, the exception is not caught here.
         Try
-            RichEditText.SelectionFont = New Font(NameSchriftfamilienname, AktuelleSchriftart.Size, FontStyle.Bold)
+            RichEditText.SelectionFont = New Font(NameSchriftfamilienname, AktuelleSchriftart.Size, AktuelleSchriftart.Style)
         Catch
             RichEditText.SelectionFont = New Font(NameSchriftfamilienname, AktuelleSchriftart.Size, FontStyle.Italic)
         End Try
@@ -325,7 +328,7 @@ Partial Public Class EditorFenster
         Aktuell = CType(ContextMenuPresets.SourceControl.Tag, Integer)
         PreSetTxT(Aktuell) = Me.RichEditText.Rtf
         ' Text that is only whitespace shows "{leer}" as the tooltip instead of blanks.
-        If Trim(Me.RichEditText.Text) = "" Then
+        If Me.RichEditText.Text.Trim() = "" Then
             PreSetToolTips.SetToolTip(btn_PreSet(Aktuell), "{leer}")
         Else
             PreSetToolTips.SetToolTip(btn_PreSet(Aktuell), Me.RichEditText.Text)
@@ -585,6 +588,7 @@ Partial Public Class EditorFenster
                 SekundenzeigerToolStripMenuItem.Enabled = True
                 UhrIstAn = True
                 Me.btn_uhr.Image = My.Resources.ico_uhran
+                btn_uhrjustieren.Enabled = True
                 Uhr.Show()
 
             Case Ein
@@ -593,6 +597,7 @@ Partial Public Class EditorFenster
                 SekundenzeigerToolStripMenuItem.Enabled = False
                 UhrIstAn = False
                 Me.btn_uhr.Image = My.Resources.ico_uhr
+                btn_uhrjustieren.Enabled = False
                 Uhr.Close()
         End Select
     End Sub
@@ -729,11 +734,13 @@ Partial Public Class EditorFenster
     ''' 190 and y 10 and 90; parts beyond the box are clipped.
     ''' </summary>
     Private Sub RahmenMalen(ByVal Li As Integer, ByVal Ob As Integer, ByVal Br As Integer, ByVal Ho As Integer)
+        If GAER IsNot Nothing Then GAER.Dispose()
         GAER = New Bitmap(PaddingBox.Width, PaddingBox.Height)
         g_GAER = Graphics.FromImage(GAER)
         ' This changes the shared pen Stift, so later drawing with it is dashed as well.
         Stift.DashStyle = Drawing2D.DashStyle.Dash
         g_GAER.DrawRectangle(Stift, Li, Ob, Br, Ho)
+        g_GAER.Dispose()
         PaddingBox.Image = GAER
     End Sub
 

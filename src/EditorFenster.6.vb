@@ -86,11 +86,11 @@ Partial Public Class EditorFenster
     ''' </summary>
     Private Sub gTBar_eZettelTransparenz_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gTBar_eZettelTransparenz.ValueChanged
         If Me.Cursor = Cursors.Help Then
+            Me.Cursor = System.Windows.Forms.Cursors.Default
             TransparenzHelpClick = True
             gTBar_eZettelTransparenz.Value = eZettelFenster.Opacity * 100
             Dim HilfeString As String = hp_iW1Hilfe.GetHelpString(DirectCast(sender, Control))
             Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeString)
-            Me.Cursor = System.Windows.Forms.Cursors.Default
             Exit Sub
         Else
             If TransparenzHelpClick = False Then

@@ -191,6 +191,20 @@ Public Class BedienungTests
                   Editor.btn_uhr.PerformClick()
                   Assert.True(UhrIstAn)
                   Editor.btn_uhr.PerformClick()
+                  ' Über einen Preset-Knopf gefahren und geklickt: Hilfe statt Vorgabetext
+                  Editor.RichEditText.Text = "Eigener Text"
+                  Dim Knopf1 As Button = Editor.Controls.OfType(Of Button)().First(Function(b) b.ContextMenuStrip Is Editor.ContextMenuPresets And b.Text = "1")
+                  Editor.btn_help.PerformClick()
+                  GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Knopf1, {New MouseEventArgs(MouseButtons.None, 0, 2, 2, 0)})
+                  Knopf1.PerformClick()
+                  Assert.Equal("Eigener Text", Editor.RichEditText.Text)
+                  Assert.Same(Cursors.Default, Editor.Cursor)
+                  ' Der Deckkraftregler springt im Hilfemodus zurück, der nächste Zug wirkt wieder
+                  Editor.btn_help.PerformClick()
+                  Editor.gTBar_eZettelTransparenz.Value = 40
+                  Assert.Equal(100, Editor.gTBar_eZettelTransparenz.Value)
+                  Editor.gTBar_eZettelTransparenz.Value = 60
+                  Assert.Equal(0.6, Global.miraTra.My.MyProject.Forms.eZettelFenster.Opacity, 2)
               End Sub)
     End Sub
 

@@ -122,6 +122,38 @@ Public Class EditorTests
                   Assert.Equal(36.0F, Editor.RichEditText.SelectionFont.Size)
                   Editor.combo_Schriften.SelectedItem = "DejaVu Serif"
                   Assert.Equal("DejaVu Serif", Editor.RichEditText.SelectionFont.Name)
+                  Assert.Equal(FontStyle.Regular, Editor.RichEditText.SelectionFont.Style)
+                  ' Buchstaben statt einer Größe getippt: die Auswahl bleibt
+                  Liste.Text = "ab"
+                  Taste(Liste, Keys.Enter)
+                  Editor.RichEditText.Select(0, 4)
+                  Assert.Equal(36.0F, Editor.RichEditText.SelectionFont.Size)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Auswahl_aus_mehreren_Schriften_vergroessern_ausrichten_und_Kuerzel_ohne_Absturz()
+        AufUi(Sub()
+                  Dim Editor = Starten("aaa bbb")
+                  Editor.RichEditText.Select(4, 3)
+                  Editor.RichEditText.SelectionFont = New Font("DejaVu Sans", 12, FontStyle.Bold)
+                  ' Alles markiert wie mit Strg+A, dann größer: jeder Abschnitt behält seinen Stil
+                  Editor.RichEditText.SelectAll()
+                  ini_SchrittSchrift = 2
+                  Editor.btn_SchriftGroesser.PerformClick()
+                  Editor.RichEditText.Select(5, 1)
+                  Assert.Equal(New Font("DejaVu Sans", 14, FontStyle.Bold), Editor.RichEditText.SelectionFont)
+                  Editor.RichEditText.Select(1, 1)
+                  Assert.Equal(New Font("DejaVu Sans", 14), Editor.RichEditText.SelectionFont)
+                  ' Eine Auswahl über beide Stile hat keine gemeinsame Schrift (Nothing): Ausrichtung, Kürzel und Schriftliste ohne Fehler
+                  Editor.RichEditText.Select(0, 7)
+                  Assert.Null(Editor.RichEditText.SelectionFont)
+                  Editor.btn_zentriert.PerformClick()
+                  Assert.Equal(Markiert, Editor.btn_zentriert.BackColor)
+                  Assert.True(Taste(Editor.RichEditText, Keys.Control Or Keys.Shift Or Keys.F).SuppressKeyPress)
+                  Editor.combo_Schriften.SelectedItem = "DejaVu Serif"
+                  Editor.RichEditText.Select(5, 1)
+                  Assert.Equal(New Font("DejaVu Sans", 14, FontStyle.Bold), Editor.RichEditText.SelectionFont)
               End Sub)
     End Sub
 
