@@ -11,76 +11,73 @@ Partial Public Class EditorFenster
             EditorVergroessern()
         End If
 
-        ' KeyData is the key code ORed with the modifier flags (Shift 0x10000, Control 0x20000,
-        ' Alt 0x40000). For example, 196678 is 0x30000 + 70: Ctrl+Shift plus the F key code.
         Select Case e.KeyData
-            Case 196678 'ctrl, shift und F
+            Case Keys.Control Or Keys.Shift Or Keys.F 'ctrl, shift und F
                 ' The formatting shortcuts pass the matching button as sender. btn_fett_Click
                 ' picks the action from that button's Tag, not from the handler name.
                 btn_fett_Click(btn_fett, e)
-            Case 196683
+            Case Keys.Control Or Keys.Shift Or Keys.K
                 btn_fett_Click(btn_kursiv, e)
-            Case 196693
+            Case Keys.Control Or Keys.Shift Or Keys.U
                 btn_fett_Click(btn_unterstrichen, e)
 
-            Case 196676
+            Case Keys.Control Or Keys.Shift Or Keys.D
                 btn_fett_Click(btn_durchgestrichen, e)
 
-            Case 196684
+            Case Keys.Control Or Keys.Shift Or Keys.L
                 btn_fett_Click(btn_links, e)
-            Case 196698
+            Case Keys.Control Or Keys.Shift Or Keys.Z
                 btn_fett_Click(btn_zentriert, e)
-            Case 196690
+            Case Keys.Control Or Keys.Shift Or Keys.R
                 btn_fett_Click(btn_rechts, e)
 
-            Case 196795
+            Case Keys.Control Or Keys.Shift Or Keys.Oemplus
                 btn_EinzugMehr_Click(sender, e)
 
-            Case 196797
+            Case Keys.Control Or Keys.Shift Or Keys.OemMinus
                 btn_EinzugWeniger_Click(sender, e)
 
-            Case 196674
+            Case Keys.Control Or Keys.Shift Or Keys.B
                 btn_bulleton_Click(sender, e)
 
-            Case 196834
+            Case Keys.Control Or Keys.Shift Or Keys.OemBackslash
                 btn_SchriftGroesser_Click(btn_SchriftGroesser, e)
 
-            Case 131298
+            Case Keys.Control Or Keys.OemBackslash
                 btn_SchriftKleiner_Click(sender, e)
 
-            ' The cases from here on are Alt (0x40000) plus the arrow key codes 37 to 40, and they
-            ' move eZettelFenster by 5 pixels, not this form. They only act while iW1An is True.
-            Case 262181
+            ' The cases from here on are Alt plus an arrow key, and they move eZettelFenster by 5
+            ' pixels, not this form. They only act while iW1An is True.
+            Case Keys.Alt Or Keys.Left
                 If iW1An = True Then
                     eZettelFenster.Left -= 5
                 End If
-            Case 262182
+            Case Keys.Alt Or Keys.Up
                 If iW1An = True Then
                     eZettelFenster.Top -= 5
                 End If
-            Case 262183
+            Case Keys.Alt Or Keys.Right
                 If iW1An = True Then
                     eZettelFenster.Left += 5
                 End If
-            Case 262184
+            Case Keys.Alt Or Keys.Down
                 If iW1An = True Then
                     eZettelFenster.Top += 5
                 End If
-            ' Alt+Shift (0x50000) plus the arrow key codes move eZettelFenster by 1 pixel instead
-            ' of 5.
-            Case 327717
+            ' Alt+Shift plus an arrow key moves eZettelFenster by 1 pixel instead of 5.
+            Case Keys.Alt Or Keys.Shift Or Keys.Left
                 If iW1An = True Then
                     eZettelFenster.Left -= 1
                 End If
-            Case 327718
+            Case Keys.Alt Or Keys.Shift Or Keys.Up
                 If iW1An = True Then
                     eZettelFenster.Top -= 1
                 End If
-            Case 327719
+            Case Keys.Alt Or Keys.Shift Or Keys.Right
                 If iW1An = True Then
                     eZettelFenster.Left += 1
                 End If
-            Case 327720
+            Case Keys.Alt Or Keys.Shift Or Keys.Down
                 If iW1An = True Then
                     eZettelFenster.Top += 1
                 End If
@@ -93,7 +90,7 @@ Partial Public Class EditorFenster
     ' Mono reicht Alt(+Umschalt)+Pfeil nicht an RichEditText_KeyDown weiter, nur an ProcessCmdKey
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Select Case keyData
-            Case 262181 To 262184, 327717 To 327720
+            Case Keys.Alt Or Keys.Left To Keys.Alt Or Keys.Down, Keys.Alt Or Keys.Shift Or Keys.Left To Keys.Alt Or Keys.Shift Or Keys.Down
                 If msg.HWnd = RichEditText.Handle Then
                     RichEditText_KeyDown(RichEditText, New KeyEventArgs(keyData))
                     Return True

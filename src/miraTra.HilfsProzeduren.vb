@@ -430,9 +430,9 @@ fehler:
         zeit = Trim(txt_cntdwnTime.Text)
 
         Select Case taste
-            Case 96 To 105, 8, 48 To 57, 37, 39, 46
+            Case Keys.NumPad0 To Keys.NumPad9, Keys.Back, Keys.D0 To Keys.D9, Keys.Left, Keys.Right, Keys.Delete
                 'ok, nichtstun
-            Case 190
+            Case Keys.OemPeriod
                 If InStr(zeit, ":") > 0 _
                     Or txt_cntdwnTime.Text.Length > 3 Then
                     e.SuppressKeyPress = True
@@ -442,7 +442,7 @@ fehler:
                     e.SuppressKeyPress = True
                     Exit Sub
                 End If
-            Case 9, 13      'wenn Tab oder Enter
+            Case Keys.Tab, Keys.Enter      'wenn Tab oder Enter
 
                 colPos = InStr(zeit, ":")     '-> Wert im Textfeld ist min:sek,
 
