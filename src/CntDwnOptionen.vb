@@ -959,7 +959,7 @@ Fehler:
             Case 0
 
             Case Else
-                sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", 0, 1)
+                sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", vbOKOnly, 1)
                 Resume Next
         End Select
 

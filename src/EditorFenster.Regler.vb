@@ -69,12 +69,12 @@ Partial Public Class EditorFenster
             MiPu.Y = eZettelFenster.Top + eZettelFenster.Height / 2
             Dim Verh As Double = eZettelFenster.RichInfo.Width / eZettelFenster.RichInfo.Height
             Call Posi_MPDiagSV(eZettelFenster, ZD, MiPu, Verh)
-            ' The 5-pixel inset equals BoxPadding in eZettelFenster; keep them equal or the corner
+            ' Module1 and eZettelFenster each hold a BoxPadding; keep them equal or the corner
             ' drag and this slider size the text box differently.
-            eZettelFenster.RichInfo.Left = 5
-            eZettelFenster.RichInfo.Top = 5
-            eZettelFenster.RichInfo.Width = eZettelFenster.Width - 10
-            eZettelFenster.RichInfo.Height = eZettelFenster.Height - 10
+            eZettelFenster.RichInfo.Left = BoxPadding
+            eZettelFenster.RichInfo.Top = BoxPadding
+            eZettelFenster.RichInfo.Width = eZettelFenster.Width - 2 * BoxPadding
+            eZettelFenster.RichInfo.Height = eZettelFenster.Height - 2 * BoxPadding
             eZettelFenster.RichInfo.ZoomFactor = ZoomWert * Zoom_Ed
         End If
     End Sub

@@ -258,10 +258,10 @@ Module Module1
         eZettelFenster.RichInfo.BackColor = EditorFenster.RichEditText.BackColor
         Zoom_eZettel = BarToZoom(EditorFenster.gTBar_Zom.Value)
         eZettelFenster.RichInfo.ZoomFactor = Zoom_eZettel * Zoom_Ed
-        eZettelFenster.RichInfo.Left = 5
-        eZettelFenster.RichInfo.Top = 5
-        eZettelFenster.RichInfo.Width = eZettelFenster.Width - 10
-        eZettelFenster.RichInfo.Height = eZettelFenster.Height - 10
+        eZettelFenster.RichInfo.Left = BoxPadding
+        eZettelFenster.RichInfo.Top = BoxPadding
+        eZettelFenster.RichInfo.Width = eZettelFenster.Width - 2 * BoxPadding
+        eZettelFenster.RichInfo.Height = eZettelFenster.Height - 2 * BoxPadding
         StLi_eZettel = eZettelFenster.Left
         StRe_eZettel = eZettelFenster.Left + eZettelFenster.Width
         StOb_eZettel = eZettelFenster.Top
@@ -296,9 +296,9 @@ Module Module1
         EditorFenster.Height = EditorFenster.PaddingBox.Height
         EditorFenster.Width = EditorFenster.PaddingBox.Width
         EditorFenster.PaddingBox.Top = 0
-        EditorFenster.RichEditText.Top = 5
+        EditorFenster.RichEditText.Top = BoxPadding
         EditorFenster.PaddingBox.Left = 0
-        EditorFenster.RichEditText.Left = 5
+        EditorFenster.RichEditText.Left = BoxPadding
         EditorFenster.Titel.Visible = False
         EditorFenster.Top = EditorFenster.Top + 62
         EditorFenster.Left = EditorFenster.Left + 26
@@ -414,7 +414,7 @@ SchirmFehler:
         Select Case Err.Number
             Case 0
             Case Else
-                sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", 0, 1)
+                sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", vbOKOnly, 1)
                 Resume Next
         End Select
     End Sub
@@ -606,20 +606,20 @@ SchirmFehler:
             .btn_3.Top = .des_Fuss.Top + 7
 
             Select Case sw_Buttons
-                Case 0
+                Case vbOKOnly
                     .btn_2.Text = "&Ok"
                     .btn_2.Visible = True
                     .btn_2.Focus()
-                Case 1, 4, 5
-                    If sw_Buttons = 1 Then
+                Case vbOKCancel, vbYesNo, vbRetryCancel
+                    If sw_Buttons = vbOKCancel Then
                         .btn_1.Text = "&Ok"
                         .btn_3.Text = "&Abbrechen"
                     End If
-                    If sw_Buttons = 4 Then
+                    If sw_Buttons = vbYesNo Then
                         .btn_1.Text = "&Ja"
                         .btn_3.Text = "&Nein"
                     End If
-                    If sw_Buttons = 5 Then
+                    If sw_Buttons = vbRetryCancel Then
                         .btn_1.Text = "&Wiederh."
                         .btn_3.Text = "&Abbrechen"
                     End If
@@ -627,14 +627,14 @@ SchirmFehler:
                     .btn_3.Left = 205
                     .btn_1.Visible = True
                     .btn_3.Visible = True
-                Case 2, 3
-                    If sw_Buttons = 2 Then
+                Case vbAbortRetryIgnore, vbYesNoCancel
+                    If sw_Buttons = vbAbortRetryIgnore Then
                         .btn_1.Text = "&Abbrechen"
                         .btn_2.Text = "&Wiederh."
                         .btn_3.Text = "&Ignorieren"
                     End If
 
-                    If sw_Buttons = 3 Then
+                    If sw_Buttons = vbYesNoCancel Then
                         .btn_1.Text = "&Ja"
                         .btn_2.Text = "&Nein"
                         .btn_3.Text = "&Abbrechen"
@@ -657,22 +657,22 @@ SchirmFehler:
         sw_MsgBoxForm.ShowDialog()
         Select Case sw_MsgBox_GeklickterButton
             Case 1
-                If sw_Buttons = 0 Then sw_MsgBox = 1 ' 1 - vbOK        - OK-Button angeklickt.
-                If sw_Buttons = 1 Then sw_MsgBox = 1 ' 1 - vbOK        - OK-Button angeklickt.
-                If sw_Buttons = 2 Then sw_MsgBox = 3 ' 3 - vbAbort     - Abbrechen-Button angeklickt.
-                If sw_Buttons = 3 Then sw_MsgBox = 6 ' 6 - vbYes       - Ja-Button angeklickt.
-                If sw_Buttons = 4 Then sw_MsgBox = 6 ' 6 - vbYes       - Ja-Button angeklickt.
-                If sw_Buttons = 5 Then sw_MsgBox = 4
+                If sw_Buttons = vbOKOnly Then sw_MsgBox = vbOK ' OK-Button angeklickt.
+                If sw_Buttons = vbOKCancel Then sw_MsgBox = vbOK ' OK-Button angeklickt.
+                If sw_Buttons = vbAbortRetryIgnore Then sw_MsgBox = vbAbort ' Abbrechen-Button angeklickt.
+                If sw_Buttons = vbYesNoCancel Then sw_MsgBox = vbYes ' Ja-Button angeklickt.
+                If sw_Buttons = vbYesNo Then sw_MsgBox = vbYes ' Ja-Button angeklickt.
+                If sw_Buttons = vbRetryCancel Then sw_MsgBox = vbRetry
 
             Case 2
-                If sw_Buttons = 2 Then sw_MsgBox = 4 ' 4 - vbRetry     - Wiederholen-Button angeklickt.
-                If sw_Buttons = 3 Then sw_MsgBox = 7 ' 7 - vbNo        - Nein-Button angeklickt.
+                If sw_Buttons = vbAbortRetryIgnore Then sw_MsgBox = vbRetry ' Wiederholen-Button angeklickt.
+                If sw_Buttons = vbYesNoCancel Then sw_MsgBox = vbNo ' Nein-Button angeklickt.
             Case 3
-                If sw_Buttons = 1 Then sw_MsgBox = 2 ' 2 - vbCancel    - Abbrechen-Button angeklickt.
-                If sw_Buttons = 2 Then sw_MsgBox = 5 ' 5 - vbIgnore    - Ignorieren-Button angeklickt.
-                If sw_Buttons = 3 Then sw_MsgBox = 2 ' 2 - vbCancel    - Abbrechen-Button angeklickt.
-                If sw_Buttons = 4 Then sw_MsgBox = 7 ' 7 - vbNo        - Nein-Button angeklickt.
-                If sw_Buttons = 5 Then sw_MsgBox = 2
+                If sw_Buttons = vbOKCancel Then sw_MsgBox = vbCancel ' Abbrechen-Button angeklickt.
+                If sw_Buttons = vbAbortRetryIgnore Then sw_MsgBox = vbIgnore ' Ignorieren-Button angeklickt.
+                If sw_Buttons = vbYesNoCancel Then sw_MsgBox = vbCancel ' Abbrechen-Button angeklickt.
+                If sw_Buttons = vbYesNo Then sw_MsgBox = vbNo ' Nein-Button angeklickt.
+                If sw_Buttons = vbRetryCancel Then sw_MsgBox = vbCancel
 
         End Select
     End Function

@@ -288,18 +288,18 @@ Public Class OptionenFenster
             'Vorgang wurde nicht erfolgreich abgeschlossen
             errString = "iPelveza·I kann nicht feststellen, ob ein neues Update vorliegt. "
             errString += HerunterLadenFehler
-            sw_MsgBox(errString, "iPelveza·I - Info", 0, 1)
+            sw_MsgBox(errString, "iPelveza·I - Info", vbOKOnly, 1)
             Exit Sub
         End If
         ' CShort throws if Release is not a whole number within the Short range.
         Dim UpDateIndex As Short = CShort(INI_Lesen("miraTraUpDate", "Release", "0", loc_UpDate_info))
         IstGleich = String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
-        ' Release values up to 7 mean no update. The version shown in the message is not part of
-        ' the comparison.
-        If UpDateIndex <= 7 Then
+        ' Release values up to miraTraRelease mean no update. The version shown in the message is
+        ' not part of the comparison.
+        If UpDateIndex <= miraTraRelease Then
             'kein Update vorhanden
             DateiLeiseLoeschen(loc_UpDate_info)
-            sw_MsgBox("Ihre Version von iPelveza·I (" + IstGleich + ") ist auf dem neuesten Stand. Es liegt keine neues Update von iPelveza·I vor. ", "iPelveza·I - Info", 0, 1)
+            sw_MsgBox("Ihre Version von iPelveza·I (" + IstGleich + ") ist auf dem neuesten Stand. Es liegt keine neues Update von iPelveza·I vor. ", "iPelveza·I - Info", vbOKOnly, 1)
             Exit Sub
         End If
         'Update verfügbar

@@ -245,7 +245,7 @@ Case 0
 
 Case Else
 
-        sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", 0, 1)
+        sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, "Fehler", vbOKOnly, 1)
 
 End Select
 Resume Next

@@ -259,7 +259,7 @@ Partial Public Class eZettelFenster
                     ' alone and height from width over the ratio, so the cursor's Y never changes
                     ' the shape.
                     Case 1  'Kasten linke obere Ecke nachziehen'
-                        neupos_links = CursorLinksPos + 5
+                        neupos_links = CursorLinksPos + BoxPadding
                         Breit = StBr_eZettel - (neupos_links - StLi_eZettel) - (2 * BoxPadding)
                         Hoch = Breit / SeitenVh_eZettel
                         neupos_oben = StUn_eZettel - BoxPadding - Hoch
@@ -295,8 +295,8 @@ Partial Public Class eZettelFenster
                     Zoom_eZettel = Zoom
                     EditorFenster.gTBar_Zom.Value = ZoomToBar(Zoom_eZettel)
                     RichInfo.ZoomFactor = Zoom_eZettel * Zoom_Ed
-                    RichInfo.Left = 5
-                    RichInfo.Top = 5
+                    RichInfo.Left = BoxPadding
+                    RichInfo.Top = BoxPadding
                     RichInfo.Width = Breit
                     RichInfo.Height = Hoch
                 End If

@@ -181,10 +181,10 @@ Partial Public Class EditorFenster
 
                     RahmenMalen(0, 0, AkBr - 1, AkHo - 1)
 
-                    RichEditText.Left = PaddingBox.Left + 5
-                    RichEditText.Top = PaddingBox.Top + 5
-                    RichEditText.Width = PaddingBox.Width - 10
-                    RichEditText.Height = PaddingBox.Height - 10
+                    RichEditText.Left = PaddingBox.Left + BoxPadding
+                    RichEditText.Top = PaddingBox.Top + BoxPadding
+                    RichEditText.Width = PaddingBox.Width - 2 * BoxPadding
+                    RichEditText.Height = PaddingBox.Height - 2 * BoxPadding
             End Select
         End If
 
@@ -196,8 +196,8 @@ Partial Public Class EditorFenster
         eZettelFenster.Top = eZettelFenster.Top + CInt(eZettelFenster.Height / 2) - CInt(PaddingBox.Height / 2)
         eZettelFenster.Width = PaddingBox.Width
         eZettelFenster.Height = PaddingBox.Height
-        eZettelFenster.RichInfo.Width = PaddingBox.Width - 10
-        eZettelFenster.RichInfo.Height = PaddingBox.Height - 10
+        eZettelFenster.RichInfo.Width = PaddingBox.Width - 2 * BoxPadding
+        eZettelFenster.RichInfo.Height = PaddingBox.Height - 2 * BoxPadding
 
         StLi_eZettel = eZettelFenster.Left
         StOb_eZettel = eZettelFenster.Top
@@ -246,7 +246,7 @@ Partial Public Class EditorFenster
             Me.Cursor = Windows.Forms.Cursors.Default
             NewRelease = INI_Lesen("miraTraUpDate", "Release", "0", loc_UpDate_info)
 
-            If NewRelease <= 7 Then
+            If NewRelease <= miraTraRelease Then
                 DateiLeiseLoeschen(loc_UpDate_info)
                 Exit Sub
             End If
@@ -271,7 +271,7 @@ fehler:
             Exit Sub
         Case Else
             sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, _
-            "Fehler", 0, 1)
+            "Fehler", vbOKOnly, 1)
 
         End Select
 
@@ -610,7 +610,7 @@ fehler:
 
         Case Else
             sw_MsgBox("Fehler Nummer " & Err.Number & ": " & Err.Description, _
-            "Fehler", 0, 1)
+            "Fehler", vbOKOnly, 1)
             Resume Next
 
         End Select
