@@ -151,11 +151,7 @@ Public Class CntDwnOptionen
 
     End Sub
 
-    Private Sub UhrEinstellen_Move(sender As Object, e As System.EventArgs) Handles MyBase.Move
-        If LaedtCntDwnEinstellungen = False Then
-            Dim X As Integer = Left
-            Dim K As Integer = Top
-        End If
+    Private Sub CntDwnOptionen_Move(sender As Object, e As System.EventArgs) Handles MyBase.Move
     End Sub
 
     Private Sub TitelBalken_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) _

@@ -341,7 +341,7 @@ L0:
             btn_CntDwn_ZeitAnAus.Image = My.Resources.ico_CtDn_ZeitAnzAus
         End If
         ' The backslash is always inserted, even when the path or the file name is empty.
-        txt_mp3.Text = CntDwn_SignalDateiPfad & CStr("\") & CntDwn_SignalDatei
+        txt_mp3.Text = CntDwn_SignalDateiPfad & "\" & CntDwn_SignalDatei
         gTBar_Ed_CntDwnOpac.Value = CntDwn_Opacity
         Zoom_Ed = 1
 
@@ -386,7 +386,7 @@ L0:
         Dim AktSchrift As Font = RichEditText.SelectionFont
         Dim i As Int32 = 1
         ' One handler serves both buttons, and the direction comes from the button name.
-        If CStr(b.Name) = "btn_SchriftKleiner" Then i = -1
+        If b.Name = "btn_SchriftKleiner" Then i = -1
         NurAnzeigeSgAEndern = True
         Dim SelLng As Int32 = RichEditText.SelectionLength
         Dim VonDort As Int32 = RichEditText.SelectionStart
@@ -409,8 +409,7 @@ L0:
             If SGr > 96 Then SGr = 96
             ' The clamped size, 2 to 96, is built into a new Font that keeps the family and style
             ' of that character.
-            Dim SchnittFormat As FontStyle = CType(SGr, FontStyle)
-            RichEditText.SelectionFont = New System.Drawing.Font(AktSchrift.FontFamily, SchnittFormat, AktSchrift.Style)
+            RichEditText.SelectionFont = New System.Drawing.Font(AktSchrift.FontFamily, SGr, AktSchrift.Style)
         Next
         ' Restores the user's original selection, which the per-character Select calls replaced.
         RichEditText.Select(VonDort, SelLng)

@@ -112,9 +112,6 @@ Partial Public Class EditorFenster
     Private Sub combo_SchriftGroesse_LostFocus(ByVal sender As System.Object, _
                                                ByVal e As System.EventArgs) _
         Handles combo_SchriftGroesse.LostFocus
-        Dim Lokalezz
-        Lokalezz = Me.combo_SchriftGroesse.Text
-
     End Sub
 
     Private Sub combo_SchriftGroesse_SelectedValueChanged(ByVal sender As System.Object, _
@@ -193,7 +190,7 @@ Partial Public Class EditorFenster
                 Me.btn_bulleton.BackColor = Color.Transparent
             Case JA
                 RichEditText.SelectionBullet = JA
-                Me.btn_bulleton.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(96, Byte), Integer))
+                Me.btn_bulleton.BackColor = System.Drawing.Color.FromArgb(255, 204, 96)
         End Select
     End Sub
 
@@ -215,21 +212,12 @@ Partial Public Class EditorFenster
     Private Sub combo_Schriften_SelectionChangeCommitted(ByVal sender As System.Object, _
                                                          ByVal e As System.EventArgs) _
         Handles combo_Schriften.SelectionChangeCommitted
-        Dim LokaleZZstring As Object
-        LokaleZZstring = CType(Me.combo_Schriften.Text, String)
-        LokaleZZstring = Me.combo_Schriften.SelectedValue
-        LokaleZZstring = CType(Me.combo_Schriften.SelectedText, String)
     End Sub
 
 
     Private Sub combo_Schriften_SelectedValueChanged(ByVal sender As Object, _
                                                      ByVal e As System.EventArgs) _
         Handles combo_Schriften.SelectedValueChanged
-        Dim LokaleZZstring As Object
-        LokaleZZstring = CType(Me.combo_Schriften.Text, String)
-        LokaleZZstring = Me.combo_Schriften.SelectedValue
-        LokaleZZstring = CType(Me.combo_Schriften.SelectedItem.ToString(), String)
-        LokaleZZstring = CType(Me.combo_Schriften.SelectedText, String)
     End Sub
 
     Private Sub combo_Schriften_SelectedIndexChanged(ByVal sender As Object, _
@@ -237,17 +225,10 @@ Partial Public Class EditorFenster
             Handles combo_Schriften.SelectedIndexChanged
 
         Dim NameSchriftfamilienname As String
-        Dim Style As FontStyle
-        Dim AktuelleSchriftfamilie As FontFamily
         Dim AktuelleSchriftart As System.Drawing.Font
-        Dim LokaleZZstring As Object
-        LokaleZZstring = CType(Me.combo_Schriften.Text, String)
-        LokaleZZstring = Me.combo_Schriften.SelectedValue
-        NameSchriftfamilienname = CType(Me.combo_Schriften.SelectedItem.ToString, String)
+        NameSchriftfamilienname = Me.combo_Schriften.SelectedItem.ToString
         If RichEditText.SelectionFont Is Nothing Then Exit Sub ' mehrere Schriften in der Auswahl
-        AktuelleSchriftfamilie = CType(RichEditText.SelectionFont.FontFamily, FontFamily)
-        AktuelleSchriftart = CType(RichEditText.SelectionFont, Font)
-        Style = Nothing
+        AktuelleSchriftart = RichEditText.SelectionFont
         ' The Font constructor throws if the family lacks the current style; then italic is tried.
         ' If that also fails, the exception is not caught here.
         Try
@@ -255,7 +236,6 @@ Partial Public Class EditorFenster
         Catch
             RichEditText.SelectionFont = New Font(NameSchriftfamilienname, AktuelleSchriftart.Size, FontStyle.Italic)
         End Try
-        LokaleZZstring = CType(Me.combo_Schriften.SelectedText, String)
 
     End Sub
 #End Region
@@ -280,9 +260,9 @@ Partial Public Class EditorFenster
         StatusAnfang = Me.TopMost
         Select Case StatusAnfang
             Case NEIN
-                Me.btn_Vordergrund.BackColor = Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(125, Byte), Integer), CType(CType(61, Byte), Integer))
+                Me.btn_Vordergrund.BackColor = Color.FromArgb(102, 125, 61)
             Case JA
-                Me.btn_Vordergrund.BackColor = Color.FromArgb(CType(CType(190, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(160, Byte), Integer))
+                Me.btn_Vordergrund.BackColor = Color.FromArgb(190, 208, 160)
         End Select
 
     End Sub
@@ -577,11 +557,9 @@ Partial Public Class EditorFenster
         Handles UhrAnToolStripMenuItem.Click
         Const Ein = True
         Const Aus = False
-        Dim ausDynamischenGrundenNichtMehrDieZustandVarUaufrechterhaltenWirddaKorrektur As Boolean
         ' The Select tests the state before the toggle: Aus means the clock is off now and gets
         ' switched on.
-        ausDynamischenGrundenNichtMehrDieZustandVarUaufrechterhaltenWirddaKorrektur = UhrIstAn
-        Select Case ausDynamischenGrundenNichtMehrDieZustandVarUaufrechterhaltenWirddaKorrektur
+        Select Case UhrIstAn
             Case Aus
                 UhrAnToolStripMenuItem.Checked = True
                 UhrAnpassenToolStripMenuItem.Enabled = True
@@ -668,10 +646,8 @@ Partial Public Class EditorFenster
         Handles miraTraAnzeigenToolStripMenuItem.Click
         Const Ein = True
         Const Aus = False
-        Dim Korrekturvariablezustand As Boolean
-        Korrekturvariablezustand = iW1An
         ' Aus means the window is hidden now and gets shown.
-        Select Case Korrekturvariablezustand
+        Select Case iW1An
             Case Aus
                 btn_zeigen.Image = Me.ButtonImageList.Images(0)
                 eZettelFenster.Show()

@@ -44,8 +44,6 @@ Public Class Uhr
         Dim Strich As New Pen(Farbe_StdStr, 1)
         Dim StrichMin As New Pen(Farbe_MinStr, 1)
 
-        Dim dicker As New SolidBrush(Farbe_MinStr)
-
         ZeigerS.EndCap = Drawing2D.LineCap.Triangle
         ZeigerS.StartCap = Drawing2D.LineCap.Square
 
@@ -196,7 +194,6 @@ Public Class Uhr
         ZeigerH.Dispose()
         Strich.Dispose()
         StrichMin.Dispose()
-        dicker.Dispose()
 
     End Sub
 

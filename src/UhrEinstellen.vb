@@ -25,7 +25,6 @@ Partial Public Class UhrEinstellen
       Dim i As Integer
       Dim Str1, Str2 As String
       Dim Schirm As System.Windows.Forms.Screen
-      Dim ezetLeft, eZetTop As Integer
 
 
       hp_iW1Hilfe.HelpNamespace = miraTraHilfeDatei
@@ -80,12 +79,6 @@ Partial Public Class UhrEinstellen
 
       LaedtUhrEinstellungen = False
 
-      If iW1An Then
-         eZetTop = eZettelFenster.Top
-         ezetLeft = eZettelFenster.Left
-      Else
-      End If
-
       Exit Sub
 L0:   ' Error handling
       Select Case Err.Number
@@ -97,12 +90,6 @@ L0:   ' Error handling
    End Sub
 
    Private Sub UhrEinstellen_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Move
-      Dim x, y As Integer
-
-      If Not LaedtUhrEinstellungen Then
-         x = Left
-         y = Top
-      End If
    End Sub
 
    ''' <summary>

@@ -138,8 +138,8 @@ Partial Public Class eZettelFenster
     Private Sub tmr_miraTraAutoAus_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmr_miraTraAutoAus.Tick
         'Automatische Lautsprecher- , Text- und Bildausschaltung'
         If iW1AutoAus = True And AusZeit <> "0" Then
-            Dim StundeAusZeit As Integer = Int(CInt(Mid(AusZeit, 1, 2)))
-            Dim MinuteAusZeit As Integer = Int(CInt(Mid(AusZeit, 4, 2)) + iW1AutoAusZeit)
+            Dim StundeAusZeit As Integer = CInt(Mid(AusZeit, 1, 2))
+            Dim MinuteAusZeit As Integer = CInt(Mid(AusZeit, 4, 2)) + iW1AutoAusZeit
             If MinuteAusZeit >= 60 Then
                 MinuteAusZeit -= 60
                 StundeAusZeit += 1
@@ -212,7 +212,7 @@ Partial Public Class eZettelFenster
     ''' resize started by a press in a zone, it resizes.
     ''' </summary>
     Private Sub eZettelFenster_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, InfoPaddingBox.MouseMove
-        Dim ZugeNah, TastenDruckErgebnis As Boolean
+        Dim ZugeNah As Boolean
         ZugeNah = False
         If PadGrAEndAkt = True And e.Button = System.Windows.Forms.MouseButtons.Left Then
             ZugeNah = True
