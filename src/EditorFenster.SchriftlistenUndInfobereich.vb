@@ -48,12 +48,12 @@ Partial Public Class EditorFenster
     Private Sub btn_min_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) _
         Handles btn_min.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         ' In help mode a click shows the help topic for this control instead of running its
         ' action, then leaves help mode.
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -67,10 +67,10 @@ Partial Public Class EditorFenster
                                            ByVal e As System.EventArgs) _
         Handles combo_SchriftGroesse.Click
 
-        Dim Lokalezz As String
+        Dim HilfeText As String
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             RichEditText.Focus()
             Me.combo_SchriftGroesse.SelectionLength = 0
@@ -131,7 +131,7 @@ Partial Public Class EditorFenster
                                                  ByVal e As System.EventArgs) _
         Handles combo_SchriftGroesse.TextChanged
 
-        Dim LKonstante As Single
+        Dim NeueGroesse As Single
         Dim LokaleSchriftart As System.Drawing.Font
         ' Keine Größe (Buchstaben, 0) oder mehrere Schriften in der Auswahl (Nothing): die Auswahl bleibt, wie sie ist
         On Error Resume Next
@@ -142,23 +142,23 @@ Partial Public Class EditorFenster
             LokaleSchriftart = Me.RichEditText.SelectionFont
             Select Case ModusSchriftGroessenAEnderung
                 Case "Vorwahl"
-                    LKonstante = CType(Me.combo_SchriftGroesse.SelectedItem, Single)
+                    NeueGroesse = CType(Me.combo_SchriftGroesse.SelectedItem, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
-                                                           LKonstante, _
+                                                           NeueGroesse, _
                                                            LokaleSchriftart.Style)
 
                     Me.RichEditText.Focus()
 
                 Case "Tippend"
                 Case "Getippt"
-                    LKonstante = CType(Me.combo_SchriftGroesse.Text, Single)
+                    NeueGroesse = CType(Me.combo_SchriftGroesse.Text, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
-                                                           LKonstante, _
+                                                           NeueGroesse, _
                                                            LokaleSchriftart.Style)
                 Case "Knopf"
-                    LKonstante = CType(Me.combo_SchriftGroesse.Text, Single)
+                    NeueGroesse = CType(Me.combo_SchriftGroesse.Text, Single)
                     RichEditText.SelectionFont = New Font(LokaleSchriftart.FontFamily, _
-                                                           LKonstante, _
+                                                           NeueGroesse, _
                                                            LokaleSchriftart.Style)
 
                     Me.RichEditText.Focus()
@@ -175,9 +175,9 @@ Partial Public Class EditorFenster
         Dim StatusAnfang As Boolean
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Dim Lokalezz As String
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            Dim HilfeText As String
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -198,10 +198,10 @@ Partial Public Class EditorFenster
     Private Sub combo_Schriften_Click(ByVal sender As System.Object, _
                                       ByVal e As System.EventArgs) _
         Handles combo_Schriften.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             RichEditText.Focus()
             Me.combo_Schriften.SelectionLength = 0
             Me.Cursor = Cursors.Default
@@ -249,9 +249,9 @@ Partial Public Class EditorFenster
         Dim StatusAnfang As Boolean
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Dim Lokalezz As String
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            Dim HilfeText As String
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -323,11 +323,11 @@ Partial Public Class EditorFenster
     Private Sub btn_sperren_Click(ByVal sender As System.Object, _
                                   ByVal e As System.EventArgs) _
         Handles btn_sperren.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -373,29 +373,29 @@ Partial Public Class EditorFenster
     ''' Brings the running slide show program to the front, found by the process name POWERPNT.
     ''' </summary>
     Private Sub ZurPraesentationSchalten()
-        Dim iDxx As Integer
-        Dim iMaxDxx As Integer
-        Dim AWSatz As String
-        Dim ZZ As System.IntPtr
-        Dim Liste As System.Array
-        Dim AWSPPT As String
-        AWSPPT = ""
+        Dim ProzessNr As Integer
+        Dim LetzteProzessNr As Integer
+        Dim ProzessName As String
+        Dim FensterHandle As System.IntPtr
+        Dim Liste As Process()
+        Dim PPTFensterTitel As String
+        PPTFensterTitel = ""
         Liste = Process.GetProcessesByName("POWERPNT") ' nur diese: Mono wirft bei ProcessName eines inzwischen beendeten Prozesses
-        iMaxDxx = Liste.Length - 1
-        For iDxx = 0 To iMaxDxx
-            AWSatz = (CType(Liste.GetValue(iDxx), Process)).ProcessName
+        LetzteProzessNr = Liste.Length - 1
+        For ProzessNr = 0 To LetzteProzessNr
+            ProzessName = Liste(ProzessNr).ProcessName
             ' With several matching processes, the last one in the list wins; one with an empty
-            ' window title leaves AWSPPT empty and nothing is switched.
-            Select Case AWSatz
+            ' window title leaves PPTFensterTitel empty and nothing is switched.
+            Select Case ProzessName
                 Case "POWERPNT"
-                    AWSPPT = (CType(Liste.GetValue(iDxx), Process)).MainWindowTitle
+                    PPTFensterTitel = Liste(ProzessNr).MainWindowTitle
             End Select
         Next
-        If AWSPPT <> "" Then
+        If PPTFensterTitel <> "" Then
             ' FindWindow matches the whole window title exactly and returns a zero handle if no
             ' window has it. SetForegroundWindow then does nothing.
-            ZZ = FindWindow(Nothing, AWSPPT)   ' Liefert den Handle des Fensters in DLL, Benötigt für SetforegroundWindow()
-            SetForegroundWindow(ZZ)
+            FensterHandle = FindWindow(Nothing, PPTFensterTitel)   ' Liefert den Handle des Fensters in DLL, Benötigt für SetforegroundWindow()
+            SetForegroundWindow(FensterHandle)
         End If
     End Sub
 #End Region
@@ -466,11 +466,11 @@ Partial Public Class EditorFenster
     Private Sub btn_uhr_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) _
         Handles btn_uhr.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -493,11 +493,11 @@ Partial Public Class EditorFenster
     Private Sub btn_uhrjustieren_Click(ByVal sender As System.Object, _
                                        ByVal e As System.EventArgs) _
         Handles btn_uhrjustieren.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -581,10 +581,10 @@ Partial Public Class EditorFenster
     End Sub
 
     Private Sub btn_Notify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Notify.Click
-        Dim Lokalezz As String
+        Dim HilfeText As String
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -675,11 +675,11 @@ Partial Public Class EditorFenster
 
     Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
 
-        Dim Lokalezz As String
+        Dim HilfeText As String
         RichEditText.Focus()
         If Me.Cursor Is Cursors.Help Then
-            Lokalezz = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
-            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, Lokalezz)
+            HilfeText = hp_iW1Hilfe.GetHelpString(CType(sender, Control))
+            Help.ShowHelp(Me, hp_iW1Hilfe.HelpNamespace, HelpNavigator.Topic, HilfeText)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If

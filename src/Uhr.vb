@@ -29,7 +29,7 @@ Public Class Uhr
         PictureBox1.Top = 0
         PictureBox1.Left = 0
 
-        Dim Peter = Graphics.FromImage(Bild)
+        Dim Grafik = Graphics.FromImage(Bild)
 
         Dim Font1 As New Font("Comic Sans MS", 6, FontStyle.Bold)
 
@@ -77,15 +77,15 @@ Public Class Uhr
 
         Dim mitZahlen As Boolean = False
 
-        Peter.SmoothingMode = Drawing2D.SmoothingMode.None
+        Grafik.SmoothingMode = Drawing2D.SmoothingMode.None
 
-        Peter.TextRenderingHint = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
+        Grafik.TextRenderingHint = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
 
         'Zifferblatt
         If ZBAn Then
             ZBFarbe.Dispose()
             ZBFarbe = New SolidBrush(Farbe_ZB)
-            Peter.FillEllipse(ZBFarbe, CSng(UhrMPx - UhrRadius), CSng(UhrMPy - UhrRadius), CSng(2 * UhrRadius), CSng(2 * UhrRadius))
+            Grafik.FillEllipse(ZBFarbe, CSng(UhrMPx - UhrRadius), CSng(UhrMPy - UhrRadius), CSng(2 * UhrRadius), CSng(2 * UhrRadius))
         End If
         If ZBRandAn Then
             Dim ZBRand As New Pen(Farbe_ZBRand, ZBRandBreite)
@@ -98,7 +98,7 @@ Public Class Uhr
             ZBRy = UhrMPy - UhrRadius - ZBRandBreite * 0.5
             ZBRW = 2 * (UhrRadius + ZBRandBreite * 0.5)
 
-            Peter.DrawEllipse(ZBRand, ZBRx, ZBRy, ZBRW, ZBRW)
+            Grafik.DrawEllipse(ZBRand, ZBRx, ZBRy, ZBRW, ZBRW)
             ZBRand.Dispose()
         End If
 
@@ -117,7 +117,7 @@ Public Class Uhr
                     XPos = UhrMPx + Math.Cos(s * Math.PI / 180) * UhrRadius
                     YPos = UhrMPy - Math.Sin(s * Math.PI / 180) * UhrRadius
                     StrichMin.Width = ZeigerSBreite / 2
-                    Peter.DrawLine(StrichMin, XPos0, YPos0, XPos, YPos)
+                    Grafik.DrawLine(StrichMin, XPos0, YPos0, XPos, YPos)
                 End If
                 s = s + 6
             Loop
@@ -134,7 +134,7 @@ Public Class Uhr
                 YPos = UhrMPy - Math.Sin(s * Math.PI / 180) * UhrRadius
 
                 Strich.Width = ZeigerMBreite / 2
-                Peter.DrawLine(Strich, XPos0, YPos0, XPos, YPos)
+                Grafik.DrawLine(Strich, XPos0, YPos0, XPos, YPos)
                 s = s + 30
             Loop
         End If
@@ -148,47 +148,47 @@ Public Class Uhr
                 XPos = UhrMPx + Math.Cos(s * Math.PI / 180) * UhrRadius
                 YPos = UhrMPy - Math.Sin(s * Math.PI / 180) * UhrRadius
                 If Ziffer = 12 Then XPos = XPos - 7
-                Peter.DrawString(Str(Ziffer), Font1, Brushes.Red, XPos, YPos)
+                Grafik.DrawString(Str(Ziffer), Font1, Brushes.Red, XPos, YPos)
                 Ziffer = Ziffer - 1
                 s = s + 30
             Loop
             Font1.Dispose()
         End If
         'Zeiger kommen als letztes ins Bild
-        Peter.TranslateTransform(-UhrMPx, -UhrMPy)
+        Grafik.TranslateTransform(-UhrMPx, -UhrMPy)
         ' Hands are drawn pointing right, so -90 turns them to 12; the move to the origin,
         ' rotation and move back, all appended, turn about the clock centre. At 3:40 the angle is
         ' -90 + 90 + 20 = 20.
-        Peter.RotateTransform(-90 + Stunde * 30 + Minute \ 2, MatrixOrder.Append)
-        Peter.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
+        Grafik.RotateTransform(-90 + Stunde * 30 + Minute \ 2, MatrixOrder.Append)
+        Grafik.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
         ZeigerS.Width = ZeigerHBreite
-        Peter.DrawLine(ZeigerS, UhrMPx, UhrMPy, UhrMPx + hLang, UhrMPy)
+        Grafik.DrawLine(ZeigerS, UhrMPx, UhrMPy, UhrMPx + hLang, UhrMPy)
 
         'Minutenzeiger
-        Peter.ResetTransform()
+        Grafik.ResetTransform()
         ' The hour hand's rotation must be cleared first or the two rotations would add.
-        Peter.TranslateTransform(-UhrMPx, -UhrMPy)
+        Grafik.TranslateTransform(-UhrMPx, -UhrMPy)
         ' Integer division moves the minute hand one degree per 10 seconds, up to 5 degrees.
-        Peter.RotateTransform((-90 + Minute * 6 + Sekunde \ 10), MatrixOrder.Append)
-        Peter.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
+        Grafik.RotateTransform((-90 + Minute * 6 + Sekunde \ 10), MatrixOrder.Append)
+        Grafik.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
         ZeigerM.Width = ZeigerMBreite
-        Peter.DrawLine(ZeigerM, UhrMPx, UhrMPy, UhrMPx + mLang, UhrMPy)
+        Grafik.DrawLine(ZeigerM, UhrMPx, UhrMPy, UhrMPx + mLang, UhrMPy)
         ZeigerM.Dispose()
 
-        Peter.ResetTransform()
+        Grafik.ResetTransform()
 
         'Sekundenzeiger
         If SekZeigerAn Then
-            Peter.TranslateTransform(-UhrMPx, -UhrMPy)
-            Peter.RotateTransform(-90 + Sekunde * 6, MatrixOrder.Append)
-            Peter.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
+            Grafik.TranslateTransform(-UhrMPx, -UhrMPy)
+            Grafik.RotateTransform(-90 + Sekunde * 6, MatrixOrder.Append)
+            Grafik.TranslateTransform(UhrMPx, UhrMPy, MatrixOrder.Append)
             ZeigerH.Width = ZeigerSBreite
-            Peter.DrawLine(ZeigerH, UhrMPx, UhrMPy, UhrMPx + sLang, UhrMPy)
+            Grafik.DrawLine(ZeigerH, UhrMPx, UhrMPy, UhrMPx + sLang, UhrMPy)
             ZeigerH.Dispose()
         End If
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Bild
-        Peter.Dispose()
+        Grafik.Dispose()
         Font1.Dispose()
         ZeigerS.Dispose()
         ZeigerH.Dispose()

@@ -212,31 +212,31 @@ Partial Public Class eZettelFenster
     ''' resize started by a press in a zone, it resizes.
     ''' </summary>
     Private Sub eZettelFenster_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, InfoPaddingBox.MouseMove
-        Dim ZugeNah As Boolean
-        ZugeNah = False
+        Dim Ziehen As Boolean
+        Ziehen = False
         If PadGrAEndAkt = True And e.Button = System.Windows.Forms.MouseButtons.Left Then
-            ZugeNah = True
+            Ziehen = True
         End If
 
         Dim CursorLinksPos, CursorObenPos As Integer
         CursorLinksPos = System.Windows.Forms.Cursor.Position.X
         CursorObenPos = System.Windows.Forms.Cursor.Position.Y
 
-        Select Case ZugeNah
+        Select Case Ziehen
             Case False
-                Dim AnpassenNerstBereich As Integer = 20
+                Dim EckBereich As Integer = 20
                 PadGrAEndPot = True
                 ' Cursor.Position is in screen coordinates, matching the stored window bounds.
-                If CursorLinksPos >= StLi_eZettel And CursorLinksPos <= StLi_eZettel + AnpassenNerstBereich And CursorObenPos >= StOb_eZettel And CursorObenPos <= StOb_eZettel + AnpassenNerstBereich Then
+                If CursorLinksPos >= StLi_eZettel And CursorLinksPos <= StLi_eZettel + EckBereich And CursorObenPos >= StOb_eZettel And CursorObenPos <= StOb_eZettel + EckBereich Then
                     AEMod_eZettel = 1
                     Me.Cursor = Cursors.SizeNWSE
-                ElseIf CursorLinksPos >= StRe_eZettel - AnpassenNerstBereich And CursorLinksPos <= StRe_eZettel And CursorObenPos >= StOb_eZettel And CursorObenPos <= StOb_eZettel + AnpassenNerstBereich Then
+                ElseIf CursorLinksPos >= StRe_eZettel - EckBereich And CursorLinksPos <= StRe_eZettel And CursorObenPos >= StOb_eZettel And CursorObenPos <= StOb_eZettel + EckBereich Then
                     AEMod_eZettel = 3
                     Me.Cursor = Cursors.SizeNESW
-                ElseIf CursorLinksPos >= StLi_eZettel And CursorLinksPos <= StLi_eZettel + AnpassenNerstBereich And CursorObenPos >= StUn_eZettel - AnpassenNerstBereich And CursorObenPos <= StUn_eZettel Then
+                ElseIf CursorLinksPos >= StLi_eZettel And CursorLinksPos <= StLi_eZettel + EckBereich And CursorObenPos >= StUn_eZettel - EckBereich And CursorObenPos <= StUn_eZettel Then
                     AEMod_eZettel = 6
                     Me.Cursor = Cursors.SizeNESW
-                ElseIf CursorLinksPos >= StRe_eZettel - AnpassenNerstBereich And CursorLinksPos <= StRe_eZettel And CursorObenPos >= StUn_eZettel - AnpassenNerstBereich And CursorObenPos <= StUn_eZettel Then
+                ElseIf CursorLinksPos >= StRe_eZettel - EckBereich And CursorLinksPos <= StRe_eZettel And CursorObenPos >= StUn_eZettel - EckBereich And CursorObenPos <= StUn_eZettel Then
                     AEMod_eZettel = 8
                     Me.Cursor = Cursors.SizeNWSE
                 Else
